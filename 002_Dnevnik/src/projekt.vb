@@ -1,0 +1,112 @@
+Public Class projekt
+    Private Sub projekt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DjelatniciTableAdapter.Fill(Me.LogbookDataSet.djelatnici)
+        Me.InvestitoriTableAdapter.Fill(Me.LogbookDataSet.investitori)
+        Me.ObavijestiTableAdapter.Fill(Me.LogbookDataSet.obavijesti)
+        Me.RedovnisatiTableAdapter.Fill(Me.LogbookDataSet.redovnisati)
+        Me.DjelatnicinaprojektuTableAdapter.Fill(Me.LogbookDataSet.djelatnicinaprojektu)
+        ' Only the project whose ID is in My.Settings.izabraniprojekt is loaded; the detail tables
+        ' are filled in full and narrowed to it through the relation binding sources.
+        Me.ProjektiosnovnaTableAdapter.poIDUprojekta(Me.LogbookDataSet.projektiosnovna, My.Settings.izabraniprojekt)
+        podesistatusprojekta()
+    End Sub
+    Public Sub podesistatusprojekta()
+        Dim ukupnoodradjenih As Decimal
+        Dim predvidjenbrojsati As Decimal
+        Dim postotakodradjenih As Decimal
+        Dim maksimalno As Decimal
+        Try
+
+            ' Text converts implicitly to Decimal, so empty or non-numeric text, or zero planned
+            ' hours, throws and the empty Catch keeps the previous image.
+            predvidjenbrojsati = (PredvbrojsatiTextBox.Text)
+            ukupnoodradjenih = (UkupnoodradjenihsatiTextBox.Text)
+            ' Example: 80 of 100 planned hours is 80%; with a limit of 75 that is yellow, while
+            ' 120 of 100 is red.
+            postotakodradjenih = ukupnoodradjenih / predvidjenbrojsati * 100
+            maksimalno = (LimitisplativostiTextBox.Text)
+            If postotakodradjenih < maksimalno Then
+                PictureBox1.BackgroundImage = My.Resources.greenbg
+            End If
+            If postotakodradjenih > maksimalno And ukupnoodradjenih <= predvidjenbrojsati Then
+                PictureBox1.BackgroundImage = My.Resources.yellowbg
+            End If
+            If postotakodradjenih > maksimalno And ukupnoodradjenih > predvidjenbrojsati Then
+                PictureBox1.BackgroundImage = My.Resources.redbg
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+        If InvestitorComboBox.Text = "" Then
+            MsgBox("Izaberite investitora!")
+            Exit Sub
+        End If
+        procedurazasnimanjje()
+        ' Runs even when the save failed.
+        Label2.ForeColor = Color.DimGray
+    End Sub
+
+    Public Sub procedurazasnimanjje()
+        Dim vrijednostsatirada As Decimal
+        Dim predvidjenbrojsati As Decimal
+        Dim ukupnovrijednostukn As Decimal
+        For Each r As DataGridViewRow In DjelatnicinaprojektuDataGridView.Rows
+            Try
+                ' Cells are read by index: 3, 4 and 5 are hour rate, planned hours and planned
+                ' value in the designer's column order, so reordering columns breaks this.
+                vrijednostsatirada = (r.Cells(3).Value)
+                predvidjenbrojsati = (r.Cells(4).Value)
+                ukupnovrijednostukn = vrijednostsatirada * predvidjenbrojsati
+                r.Cells(5).Value = ukupnovrijednostukn
+            Catch ex As Exception
+            End Try
+        Next
+        Dim utvrdjenbrojsati As Decimal
+        Dim brojutrosenihsati As Decimal = 0
+        Dim ukupniplaniraniprihod As Decimal
+        utvrdjenbrojsati = (PredvbrojsatiTextBox.Text)
+        For Each r As DataGridViewRow In DjelatnicinaprojektuDataGridView.Rows
+            Try
+                ukupniplaniraniprihod = (r.Cells(4).Value)
+                brojutrosenihsati = brojutrosenihsati + ukupniplaniraniprihod
+            Catch ex As Exception
+            End Try
+        Next
+        ' Only a warning; saving continues, e.g. 100 h for the project against 60 + 30 h for
+        ' employees.
+        If brojutrosenihsati <> utvrdjenbrojsati Then
+            MsgBox("Vrijeme po djelatnicima se ne poklapa sa ukupnim vremenom za projekt. Molimo provjerite stavke! Ukupno vrijeme za projekt je " & utvrdjenbrojsati & " h" & ", a za djelatnike je ukupno upisano " & brojutrosenihsati & "h")
+        End If
+        Try
+            ' Validate and EndEdit push pending edits into the dataset before UpdateAll; any
+            ' failure is swallowed and the success message is skipped.
+            Me.Validate()
+            Me.ProjektiosnovnaBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.LogbookDataSet)
+            Me.ProjektiosnovnaTableAdapter.poIDUprojekta(Me.LogbookDataSet.projektiosnovna, My.Settings.izabraniprojekt)
+            Me.DjelatnicinaprojektuTableAdapter.Fill(Me.LogbookDataSet.djelatnicinaprojektu)
+            MsgBox("Uspješno snimljeno!")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub DjelatnicinaprojektuDataGridView_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DjelatnicinaprojektuDataGridView.UserAddedRow
+        Label2.ForeColor = Color.Red
+    End Sub
+
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
+        unosinvestitora.Show()
+    End Sub
+    Public Sub osvjeziinvestitore()
+        Me.InvestitoriTableAdapter.Fill(Me.LogbookDataSet.investitori)
+    End Sub
+
+    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
+        unoskorisnika.Show()
+    End Sub
+
+    Public Sub osvjezidjelatnike()
+        Me.DjelatniciTableAdapter.Fill(Me.LogbookDataSet.djelatnici)
+    End Sub
+End Class
