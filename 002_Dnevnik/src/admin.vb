@@ -167,6 +167,7 @@ Public Class admin
 
     End Sub
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+        povucipodatkezareport()
         Dim frm As New Dnevnik.testreport()
         frm.Show()
         frm.jedanjedandatumdatum()
@@ -190,11 +191,13 @@ Public Class admin
         frm.jedandjjedanprbezlimita()
     End Sub
     Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label18.Click
+        povucipodatkezareport()
         Dim frm As New Dnevnik.testreport()
         frm.Show()
         frm.sviradovinajednomprojektu()
     End Sub
     Private Sub Label19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label19.Click
+        povucipodatkezareport()
         Dim frm As New Dnevnik.testreport()
         frm.Show()
         frm.jedanprojektdatumski()

@@ -1,0 +1,76 @@
+Imports System.Reflection
+
+''' <summary>
+''' Answers the modal windows that a step opens, as a user would: each message box (keeping its
+''' text), Yes/No boxes with the given answers in turn, and the file dialog with the given file
+''' (or Cancel where none is given).
+''' </summary>
+Public Class Modalni
+    Public ReadOnly Poruke As New List(Of String)
+    Private ReadOnly odgovori As Queue(Of DialogResult)
+    Private ReadOnly datoteka As String
+    Private izabrano As Boolean
+
+    Private Sub New(ByVal datoteka As String, ByVal odgovori() As DialogResult)
+        Me.datoteka = datoteka
+        Me.odgovori = New Queue(Of DialogResult)(odgovori)
+    End Sub
+
+    Public Shared Function Pokreni(ByVal korak As Action, ByVal ParamArray odgovori() As DialogResult) As Modalni
+        Return PokreniSDatotekom(korak, Nothing, odgovori)
+    End Function
+
+    Public Shared Function PokreniSDatotekom(ByVal korak As Action, ByVal datoteka As String, ByVal ParamArray odgovori() As DialogResult) As Modalni
+        Dim m As New Modalni(datoteka, odgovori)
+        Dim sat As New Timer With {.Interval = 50}
+        AddHandler sat.Tick, AddressOf m.Odgovaraj
+        sat.Start()
+        Try
+            korak()
+            Application.DoEvents()
+        Finally
+            sat.Stop()
+            sat.Dispose()
+        End Try
+        Return m
+    End Function
+
+    Private Sub Odgovaraj(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                Poruke.Add(CStr(Polje(f, "msgbox_text")))
+                If CType(Polje(f, "msgbox_buttons"), MessageBoxButtons) = MessageBoxButtons.OK Then
+                    f.DialogResult = DialogResult.OK
+                Else
+                    f.DialogResult = odgovori.Dequeue()
+                End If
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                If datoteka Is Nothing Then
+                    f.DialogResult = DialogResult.Cancel
+                Else
+                    Dim dijalog As Form = f
+                    If izabrano Then Return
+                    izabrano = True
+                    f.BeginInvoke(New Action(Sub()
+                                                 Kontrole(dijalog).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = datoteka
+                                                 Kontrole(dijalog).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                             End Sub))
+                    Return
+                End If
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Polje(ByVal o As Object, ByVal ime As String) As Object
+        Return o.GetType().GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+    End Function
+
+    Public Shared Function Kontrole(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(k) {k}.Concat(Kontrole(k)))
+    End Function
+
+    ''' <summary>A click on a control, as the mouse gives it (Labels serve as buttons here).</summary>
+    Public Shared Sub Klik(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+End Class
