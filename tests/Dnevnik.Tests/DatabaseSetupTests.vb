@@ -15,6 +15,8 @@ Public Class DatabaseSetupTests
         File.Copy(Path.Combine(bin, "Dnevnik.exe.config"), Path.Combine(mapa, "Dnevnik.exe.config"))
         File.WriteAllText(Path.Combine(mapa, "logbook.accdb"), "")
         Environment.CurrentDirectory = mapa
+        ' Mono's file dialog would open in the folder it saw last; it opens in the working folder without it.
+        File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono", "mwf_config"))
     End Sub
 
     <TearDown> Public Sub Pocisti()
@@ -34,7 +36,7 @@ Public Class DatabaseSetupTests
         Dim m = Modalni.PokreniSDatotekom(Sub() f.Button1.PerformClick(), baza)
 
         Assert.That(Veza(), [Is].EqualTo("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & baza))
-        Assert.That(m.Poruke, [Is].EqualTo({"Putanja do baze podešena! Molimo ponovno pokrenite program Dnevnik rada!"}))
+        Assert.That(m.Poruke.Last(), [Is].EqualTo("Putanja do baze podešena! Molimo ponovno pokrenite program Dnevnik rada!"))
         Assert.That(f.IsDisposed, [Is].True)
     End Sub
 
@@ -45,7 +47,7 @@ Public Class DatabaseSetupTests
         Dim m = Modalni.Pokreni(Sub() f.Button1.PerformClick())
 
         Assert.That(File.ReadAllText(Path.Combine(mapa, "Dnevnik.exe.config")), [Is].EqualTo(prije))
-        Assert.That(m.Poruke, [Is].Empty)
+        Assert.That(m.Poruke, Has.None.StartsWith("Putanja do baze"))
         Assert.That(f.Visible, [Is].True)
         f.Close()
     End Sub

@@ -9,7 +9,7 @@ Public Class Modalni
     Public ReadOnly Poruke As New List(Of String)
     Private ReadOnly odgovori As Queue(Of DialogResult)
     Private ReadOnly datoteka As String
-    Private izabrano As Boolean
+    Private cekanje As Integer
 
     Private Sub New(ByVal datoteka As String, ByVal odgovori() As DialogResult)
         Me.datoteka = datoteka
@@ -48,14 +48,16 @@ Public Class Modalni
                 If datoteka Is Nothing Then
                     f.DialogResult = DialogResult.Cancel
                 Else
+                    ' Mono's dialog may first show a message box of its own; the file is given once none is open.
                     Dim dijalog As Form = f
-                    If izabrano Then Return
-                    izabrano = True
+                    If Application.OpenForms.OfType(Of Form).Any(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible) Then Continue For
+                    cekanje += 1
+                    If cekanje > 200 Then f.DialogResult = DialogResult.Cancel
+                    If cekanje Mod 10 <> 1 Then Continue For
                     f.BeginInvoke(New Action(Sub()
                                                  Kontrole(dijalog).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = datoteka
                                                  Kontrole(dijalog).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
                                              End Sub))
-                    Return
                 End If
             End If
         Next
