@@ -4,15 +4,11 @@ Public Class noviprojekt
         Me.InvestitoriTableAdapter.Fill(Me.LogbookDataSet.investitori)
         Me.DjelatniciTableAdapter.Fill(Me.LogbookDataSet.djelatnici)
 
-        'novi projekt je aktivan, počinje danas i još nema odrađenih sati
+        'novi projekt je aktivan i počinje danas
         With Me.LogbookDataSet.projektiosnovna
             .aktivanColumn.DefaultValue = True
             .datumpocetkaColumn.DefaultValue = Today
             .planiranikrajColumn.DefaultValue = Today
-            For Each stupac As DataColumn In {.ukupnoodradjenihsatiColumn, .ukupnoredvonihsatiColumn, .ukupnoprekovremenihsatiColumn, _
-                                              .vrijednostredovnihsatiuknColumn, .vrijednostprekovremenihuknColumn, .ukupnovrijednostuknColumn}
-                stupac.DefaultValue = 0
-            Next
         End With
         Me.ProjektiosnovnaBindingSource.AddNew()
     End Sub

@@ -75,6 +75,24 @@ Public MustInherit Class DnevnikTest
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
     End Sub
 
+    Protected Function DodajInvestitora(ByVal naziv As String, ByVal email As String) As Integer
+        Sql("INSERT INTO investitori (Naziv, Email) VALUES (@p0, @p1)", naziv, email)
+        Return CInt(Sql("SELECT MAX(ID) FROM investitori"))
+    End Function
+
+    Protected Function DodajProjekt(ByVal broj As String, ByVal investitor As Integer, ByVal predvidjeno As Integer, ByVal limit As Integer, ByVal odradjeno As Integer, Optional ByVal aktivan As Boolean = True) As Integer
+        Sql("INSERT INTO projektiosnovna ([broj projekta], naziv, Investitor, datumpocetka, planiranikraj, predvbrojsati, limitisplativosti, " & _
+            "ukupnoodradjenihsati, aktivan) VALUES (@p0, @p1, @p2, @p3, @p3, @p4, @p5, @p6, @p7)", broj, "Projekt " & broj, investitor, Today, predvidjeno, limit, odradjeno, aktivan)
+        Return CInt(Sql("SELECT MAX(ID) FROM projektiosnovna"))
+    End Function
+
+    ' Logs in as Administrator (the mail server set, so no reminder) and gives admin.
+    Protected Function OtvoriAdmin() As Global.Dnevnik.admin
+        Postavke.mailserver = "localhost"
+        Prijava("Administrator", "admin")
+        Return Otvoreni(Of Global.Dnevnik.admin)()
+    End Function
+
     Protected Function Djelatnik(ByVal ime As String, ByVal kategorija As Integer, ByVal lozinka As String, Optional ByVal email As String = "") As Integer
         Sql("INSERT INTO djelatnici (Imeiprezime, Kategorija, Email, Lozinka) VALUES (@p0, @p1, @p2, @p3)", ime, kategorija, email, lozinka)
         Return CInt(Sql("SELECT ID FROM djelatnici WHERE Imeiprezime = @p0", ime))

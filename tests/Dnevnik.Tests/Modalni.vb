@@ -27,7 +27,6 @@ Public Class Modalni
         sat.Start()
         Try
             korak()
-            Application.DoEvents()
         Finally
             sat.Stop()
             sat.Dispose()
@@ -70,6 +69,14 @@ Public Class Modalni
     Public Shared Function Kontrole(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control).SelectMany(Function(k) {k}.Concat(Kontrole(k)))
     End Function
+
+    ''' <summary>Types into a bound control and leaves it, so its binding takes the value.</summary>
+    Public Shared Sub Upisi(ByVal c As Control, ByVal tekst As String)
+        c.Text = tekst
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
 
     ''' <summary>A click on a control, as the mouse gives it (Labels serve as buttons here).</summary>
     Public Shared Sub Klik(ByVal c As Control)

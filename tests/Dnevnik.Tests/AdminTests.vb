@@ -1,0 +1,151 @@
+Imports System.Drawing
+
+''' <summary>Jobs 5 to 11: the project list, deleting, new projects, the project detail, employees, investors, the mail server.</summary>
+Public Class AdminTests
+    Inherits DnevnikTest
+
+    Private Shared Function Boja(ByVal slika As Object) As Color
+        Return CType(slika, Bitmap).GetPixel(0, 0)
+    End Function
+
+    <Test> Public Sub PopisAktivnihProjekataSaSvjetlomStanjaIBrojemObavijesti()
+        Dim inv As Integer = DodajInvestitora("Grad", "")
+        DodajProjekt("P1", inv, 100, 75, 50)
+        DodajProjekt("P2", inv, 100, 75, 80)
+        DodajProjekt("P3", inv, 100, 75, 120)
+        DodajProjekt("P4", inv, 100, 75, 10, aktivan:=False)
+        Sql("INSERT INTO obavijestinacekanju (idprojekta, korisnik, tekstporuke) VALUES (1, 1, 'a'), (2, 1, 'b')")
+        Dim a = OtvoriAdmin()
+
+        Dim g = a.ProjektiosnovnaDataGridView
+        Assert.AreEqual({"P1", "P2", "P3"}, g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray())
+        Dim boje = g.Rows.Cast(Of DataGridViewRow).Select(Function(r)
+                                                                 Dim x = r.Cells(9).FormattedValue
+                                                                 Return Boja(r.Cells(10).Value)
+                                                             End Function).ToArray()
+        Assert.AreEqual({Color.FromArgb(0, 128, 0), Color.FromArgb(255, 255, 0), Color.FromArgb(255, 0, 0)}.Select(Function(c) c.ToArgb()), boje.Select(Function(c) c.ToArgb()))
+        Assert.AreEqual("2", a.Label22.Text)
+        Assert.IsTrue(a.Label22.Visible)
+    End Sub
+
+    <Test> Public Sub BrisanjeProjektaTrazPotvrduIMakneGaSPopisa()
+        Dim inv As Integer = DodajInvestitora("Grad", "")
+        DodajProjekt("P1", inv, 100, 75, 0)
+        Dim p2 As Integer = DodajProjekt("P2", inv, 100, 75, 0)
+        Dim a = OtvoriAdmin()
+        a.ProjektiosnovnaDataGridView.ClearSelection()
+        a.ProjektiosnovnaDataGridView.Rows(1).Selected = True
+
+        Modalni.Pokreni(Sub() a.ObrišiIzabraniprojektToolStripMenuItem.PerformClick(), DialogResult.No)
+        Assert.AreEqual(2, a.ProjektiosnovnaDataGridView.Rows.Count)
+
+        Modalni.Pokreni(Sub() a.ObrišiIzabraniprojektToolStripMenuItem.PerformClick(), DialogResult.Yes)
+        Assert.AreEqual({"P1"}, a.ProjektiosnovnaDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray())
+        Assert.AreEqual(0, CInt(Sql("SELECT aktivan FROM projektiosnovna WHERE ID = @p0", p2)))
+    End Sub
+
+    <Test> Public Sub NoviProjektSeSnimaIPojavljujeNaPopisu()
+        Dim inv As Integer = DodajInvestitora("Grad", "")
+        Dim a = OtvoriAdmin()
+        Modalni.Klik(a.Label3)
+        Dim n = Otvoreni(Of Global.Dnevnik.noviprojekt)()
+        Modalni.Upisi(n.Broj_projektaTextBox, "2026-07")
+        Modalni.Upisi(n.NazivTextBox, "Vrtić")
+        n.InvestitorComboBox.SelectedValue = inv
+        Modalni.Upisi(n.PredvbrojsatiTextBox, "300")
+        Modalni.Upisi(n.LimitisplativostiTextBox, "80")
+        n.VoditeljprojektaComboBox.SelectedValue = 1
+        Modalni.Klik(n.Label11)
+        Assert.IsTrue(n.IsDisposed)
+
+        Modalni.Klik(a.Label12)
+        Dim r = a.ProjektiosnovnaDataGridView.Rows.Cast(Of DataGridViewRow).Single()
+        Assert.AreEqual("2026-07", r.Cells(1).Value)
+        Assert.AreEqual(300, r.Cells(7).Value)
+        Assert.AreEqual(inv, CInt(Sql("SELECT Investitor FROM projektiosnovna WHERE naziv = 'Vrtić' AND aktivan")))
+    End Sub
+
+    <Test> Public Sub OtvoriProjektBezProjektaJavljaPoruku()
+        Dim a = OtvoriAdmin()
+        Assert.AreEqual({"Niste izabrali nijedan projekt ili nemate kreiranih projekata!"}, Modalni.Pokreni(Sub() Modalni.Klik(a.Label5)).Poruke)
+        Assert.IsNull(Otvoreni(Of Global.Dnevnik.projekt)())
+    End Sub
+
+    <Test> Public Sub DetaljProjektaSnimaDjelatnikeIPlaniranuVrijednost()
+        Dim inv As Integer = DodajInvestitora("Grad", "")
+        DodajProjekt("P1", inv, 100, 75, 0)
+        Dim p2 As Integer = DodajProjekt("P2", inv, 100, 75, 80)
+        Dim ana As Integer = Djelatnik("Ana", 2, "a")
+        Sql("INSERT INTO djelatnicinaprojektu (idprojekta, iddjelatnika, vrijednostsatarada, predvidjenbrojsati) VALUES (@p0, @p1, 40, 60)", p2, ana)
+        Sql("INSERT INTO obavijesti (idprojekta, korisnik, tekstporuke, poslano, datum) VALUES (@p0, 1, 'Poslano', 'Grad', @p1)", p2, Today)
+        Dim a = OtvoriAdmin()
+        a.ProjektiosnovnaDataGridView.ClearSelection()
+        a.ProjektiosnovnaDataGridView.Rows(1).Selected = True
+        Modalni.Klik(a.Label5)
+
+        Dim p = Otvoreni(Of Global.Dnevnik.projekt)()
+        Assert.AreEqual("Projekt P2", CType(p.ProjektiosnovnaBindingSource.Current, DataRowView)("naziv"))
+        Assert.AreEqual("100", p.PredvbrojsatiTextBox.Text)
+        Assert.AreEqual(1, p.ObavijestiBindingSource.Count)
+        Assert.AreEqual(Color.Yellow.ToArgb(), Boja(p.PictureBox1.BackgroundImage).ToArgb())
+
+        Dim poruke = Modalni.Pokreni(Sub() Modalni.Klik(p.Label2)).Poruke
+        Assert.That(poruke(0), Does.StartWith("Vrijeme po djelatnicima se ne poklapa"))
+        Assert.AreEqual("Uspješno snimljeno!", poruke.Last())
+        Assert.AreEqual(1, CInt(Sql("SELECT COUNT(*) FROM djelatnicinaprojektu WHERE idprojekta = @p0 AND iddjelatnika = @p1", p2, ana)))
+    End Sub
+
+    <Test> Public Sub DjelatniciSeUredjujuIDodaju()
+        Dim a = OtvoriAdmin()
+        Modalni.Klik(a.Label2)
+        a.LogbookDataSet.djelatnici(0).Email = "ured@biro.hr"
+        Modalni.Pokreni(Sub() Modalni.Klik(a.Label8))
+        Assert.AreEqual("ured@biro.hr", Sql("SELECT Email FROM djelatnici WHERE ID = 1"))
+
+        Modalni.Klik(a.Label4)
+        Dim u = Otvoreni(Of Global.Dnevnik.unoskorisnika)()
+        Modalni.Upisi(u.ImeiprezimeTextBox, "Marko Novak")
+        Modalni.Upisi(u.KategorijaTextBox, "2")
+        Modalni.Upisi(u.LozinkaTextBox, "marko")
+        Modalni.Klik(u.Label11)
+        Assert.IsTrue(u.IsDisposed)
+        Assert.IsTrue(a.LogbookDataSet.djelatnici.Any(Function(d) d.Imeiprezime = "Marko Novak"))
+        ZatvoriSve()
+
+        Prijava("Marko Novak", "marko")
+        Assert.IsNotNull(Otvoreni(Of Global.Dnevnik.evidencijasati)())
+    End Sub
+
+    <Test> Public Sub InvestitoriSeUredjujuIDodajuAOdustajanjePita()
+        DodajInvestitora("Grad", "")
+        Dim a = OtvoriAdmin()
+        Modalni.Klik(a.Label2)
+        a.LogbookDataSet.investitori(0).Email = "grad@grad.hr"
+        Modalni.Pokreni(Sub() Modalni.Klik(a.Label11))
+        Assert.AreEqual("grad@grad.hr", Sql("SELECT Email FROM investitori"))
+
+        Modalni.Klik(a.Label7)
+        Dim u = Otvoreni(Of Global.Dnevnik.unosinvestitora)()
+        Modalni.Upisi(u.NazivTextBox, "Županija")
+        Modalni.Pokreni(Sub() Modalni.Klik(u.Label7), DialogResult.No)
+        Assert.IsFalse(u.IsDisposed)
+        Modalni.Klik(u.Label11)
+        Assert.AreEqual(2, a.LogbookDataSet.investitori.Count)
+        Assert.AreEqual(1, CInt(Sql("SELECT COUNT(*) FROM investitori WHERE Naziv = 'Županija'")))
+
+        Modalni.Klik(a.Label7)
+        u = Otvoreni(Of Global.Dnevnik.unosinvestitora)()
+        Modalni.Upisi(u.NazivTextBox, "Odbačen")
+        Modalni.Pokreni(Sub() Modalni.Klik(u.Label7), DialogResult.Yes)
+        Assert.IsTrue(u.IsDisposed)
+        Assert.AreEqual(2, CInt(Sql("SELECT COUNT(*) FROM investitori")))
+    End Sub
+
+    <Test> Public Sub PosluziteljPosteOstajeIzmeduPokretanja()
+        Dim a = OtvoriAdmin()
+        Modalni.Klik(a.Label2)
+        a.TextBox1.Text = "mail.biro.hr"
+        Postavke.Reload()
+        Assert.AreEqual("mail.biro.hr", Postavke.mailserver)
+    End Sub
+End Class
