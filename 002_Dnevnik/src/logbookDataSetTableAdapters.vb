@@ -20,11 +20,17 @@ Namespace logbookDataSetTableAdapters
             End Set
         End Property
 
-        '''<summary>The query that Fill runs, and the table that Update writes to.</summary>
-        Protected MustOverride ReadOnly Property SelectSql() As String
+        '''<summary>The table that Update writes to; the query adapters have none.</summary>
         Protected Overridable ReadOnly Property TableName() As String
             Get
                 Return ""
+            End Get
+        End Property
+
+        '''<summary>The query that Fill runs and the named queries narrow: the whole table, unless overridden.</summary>
+        Protected Overridable ReadOnly Property SelectSql() As String
+            Get
+                Return "SELECT * FROM [" & Me.TableName & "]"
             End Get
         End Property
 
@@ -76,12 +82,12 @@ Namespace logbookDataSetTableAdapters
             If dataRows.Length = 0 Then Return 0
             Using connection As New SqliteConnection(My.Settings.logbookConnectionString)
                 connection.Open()
+                Dim columns As New List(Of DataColumn)
+                For Each column As DataColumn In dataRows(0).Table.Columns
+                    If column.ColumnName <> "ID" Then columns.Add(column)
+                Next
                 Using transaction As SqliteTransaction = connection.BeginTransaction()
                     For Each row As DataRow In dataRows
-                        Dim columns As New List(Of DataColumn)
-                        For Each column As DataColumn In row.Table.Columns
-                            If column.ColumnName <> "ID" Then columns.Add(column)
-                        Next
                         Dim values As New List(Of Object)
                         Dim sql As String
                         Select Case row.RowState
@@ -122,11 +128,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class djelatniciTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT ID, Imeiprezime, Kategorija, Email, Lozinka FROM djelatnici"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "djelatnici"
@@ -159,11 +160,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class djelatnicinaprojektuTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM djelatnicinaprojektu"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "djelatnicinaprojektu"
@@ -174,11 +170,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class investitoriTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM investitori"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "investitori"
@@ -193,11 +184,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class limitiprojektaTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM limitiprojekta"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "limitiprojekta"
@@ -208,11 +194,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class prekovremenisatiTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM prekovremenisati"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "prekovremenisati"
@@ -223,11 +204,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class projektiosnovnaTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM projektiosnovna"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "projektiosnovna"
@@ -251,11 +227,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class redovnisatiTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM redovnisati"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "redovnisati"
@@ -266,11 +237,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class obavijestiTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM obavijesti"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "obavijesti"
@@ -286,11 +252,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class obavijestinacekanjuTableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM obavijestinacekanju"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "obavijestinacekanju"
@@ -311,11 +272,6 @@ Namespace logbookDataSetTableAdapters
     Partial Public Class sati2TableAdapter
         Inherits TableAdapterBase
 
-        Protected Overrides ReadOnly Property SelectSql() As String
-            Get
-                Return "SELECT * FROM sati2"
-            End Get
-        End Property
         Protected Overrides ReadOnly Property TableName() As String
             Get
                 Return "sati2"
