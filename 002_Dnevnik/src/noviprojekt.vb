@@ -4,11 +4,13 @@ Public Class noviprojekt
         Me.InvestitoriTableAdapter.Fill(Me.LogbookDataSet.investitori)
         Me.DjelatniciTableAdapter.Fill(Me.LogbookDataSet.djelatnici)
 
-        'novi projekt je aktivan i počinje danas
+        'novi projekt je aktivan i počinje danas; stvarni kraj dobiva datum jer projekt pod Monom
+        'ne veže prazan datum na svoj DateTimePicker
         With Me.LogbookDataSet.projektiosnovna
             .aktivanColumn.DefaultValue = True
             .datumpocetkaColumn.DefaultValue = Today
             .planiranikrajColumn.DefaultValue = Today
+            .stvarnikrajColumn.DefaultValue = Today
         End With
         Me.ProjektiosnovnaBindingSource.AddNew()
     End Sub

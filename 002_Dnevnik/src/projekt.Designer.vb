@@ -693,7 +693,7 @@ Partial Class projekt
         '
         'AktivanCheckBox
         '
-        Me.AktivanCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProjektiosnovnaBindingSource, "aktivan", True))
+        Me.AktivanCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProjektiosnovnaBindingSource, "aktivan", True))
         Me.AktivanCheckBox.Location = New System.Drawing.Point(169, 132)
         Me.AktivanCheckBox.Name = "AktivanCheckBox"
         Me.AktivanCheckBox.Size = New System.Drawing.Size(20, 24)

@@ -8,6 +8,13 @@ Public Class projekt
         ' Only the project whose ID is in My.Settings.izabraniprojekt is loaded; the detail tables
         ' are filled in full and narrowed to it through the relation binding sources.
         Me.ProjektiosnovnaTableAdapter.poIDUprojekta(Me.LogbookDataSet.projektiosnovna, My.Settings.izabraniprojekt)
+        ' Mono drops a relation DataMember set while the parent binding source is still initializing,
+        ' and a grid maps its columns only when it is bound: set the relations again and rebind.
+        Me.DjelatnicinaprojektuDataGridView.DataSource = Nothing
+        Me.ObavijestiDataGridView.DataSource = Nothing
+        Me.DjelatnicinaprojektuBindingSource.DataMember = "projektiosnovna_djelatnicinaprojektu"
+        Me.ObavijestiBindingSource.DataMember = "projektiosnovna_obavijesti"
+        povezitablice()
         podesistatusprojekta()
     End Sub
     Public Sub podesistatusprojekta()
@@ -84,11 +91,20 @@ Public Class projekt
             Me.Validate()
             Me.ProjektiosnovnaBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.LogbookDataSet)
+            ' Under Mono a bound grid with a current cell loses its rows when its list is filled again.
+            Me.DjelatnicinaprojektuDataGridView.DataSource = Nothing
+            Me.ObavijestiDataGridView.DataSource = Nothing
             Me.ProjektiosnovnaTableAdapter.poIDUprojekta(Me.LogbookDataSet.projektiosnovna, My.Settings.izabraniprojekt)
             Me.DjelatnicinaprojektuTableAdapter.Fill(Me.LogbookDataSet.djelatnicinaprojektu)
+            povezitablice()
             MsgBox("Uspješno snimljeno!")
         Catch ex As Exception
         End Try
+    End Sub
+
+    Private Sub povezitablice()
+        Me.DjelatnicinaprojektuDataGridView.DataSource = Me.DjelatnicinaprojektuBindingSource
+        Me.ObavijestiDataGridView.DataSource = Me.ObavijestiBindingSource
     End Sub
 
     Private Sub DjelatnicinaprojektuDataGridView_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DjelatnicinaprojektuDataGridView.UserAddedRow

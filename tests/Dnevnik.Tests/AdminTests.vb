@@ -63,6 +63,9 @@ Public Class AdminTests
         Assert.AreEqual("2026-07", r.Cells(1).Value)
         Assert.AreEqual(300, r.Cells(7).Value)
         Assert.AreEqual(inv, CInt(Sql("SELECT Investitor FROM projektiosnovna WHERE naziv = 'Vrtić' AND aktivan")))
+        r.Selected = True
+        Modalni.Klik(a.Label5)
+        Assert.AreEqual("Vrtić", Otvoreni(Of Global.Dnevnik.projekt)().NazivTextBox.Text)
     End Sub
 
     <Test> Public Sub OtvoriProjektBezProjektaJavljaPoruku()
@@ -76,6 +79,7 @@ Public Class AdminTests
         DodajProjekt("P1", inv, 100, 75, 0)
         Dim p2 As Integer = DodajProjekt("P2", inv, 100, 75, 80)
         Dim ana As Integer = Djelatnik("Ana", 2, "a")
+        Dim ivo As Integer = Djelatnik("Ivo", 2, "i")
         Sql("INSERT INTO djelatnicinaprojektu (idprojekta, iddjelatnika, vrijednostsatarada, predvidjenbrojsati) VALUES (@p0, @p1, 40, 60)", p2, ana)
         Sql("INSERT INTO obavijesti (idprojekta, korisnik, tekstporuke, poslano, datum) VALUES (@p0, 1, 'Poslano', 'Grad', @p1)", p2, Today)
         Dim a = OtvoriAdmin()
@@ -84,15 +88,50 @@ Public Class AdminTests
         Modalni.Klik(a.Label5)
 
         Dim p = Otvoreni(Of Global.Dnevnik.projekt)()
-        Assert.AreEqual("Projekt P2", CType(p.ProjektiosnovnaBindingSource.Current, DataRowView)("naziv"))
-        Assert.AreEqual("100", p.PredvbrojsatiTextBox.Text)
-        Assert.AreEqual(1, p.ObavijestiBindingSource.Count)
+        Assert.AreEqual({"Projekt P2", "P2", "100"}, {p.NazivTextBox.Text, p.Broj_projektaTextBox.Text, p.PredvbrojsatiTextBox.Text})
+        Assert.IsTrue(p.AktivanCheckBox.Checked)
+        Assert.AreEqual("Poslano", p.ObavijestiDataGridView.Rows(0).Cells(3).Value)
         Assert.AreEqual(Color.Yellow.ToArgb(), Boja(p.PictureBox1.BackgroundImage).ToArgb())
 
+        ' A second employee, as the grid's new row adds one.
+        Dim novi = CType(p.DjelatnicinaprojektuBindingSource.AddNew(), DataRowView)
+        novi("iddjelatnika") = ivo
+        novi("vrijednostsatarada") = 50
+        novi("predvidjenbrojsati") = 30
+        novi.EndEdit()
         Dim poruke = Modalni.Pokreni(Sub() Modalni.Klik(p.Label2)).Poruke
         Assert.That(poruke(0), Does.StartWith("Vrijeme po djelatnicima se ne poklapa"))
+        Assert.That(poruke(0), Does.EndWith("je 100 h, a za djelatnike je ukupno upisano 90h"))
         Assert.AreEqual("Uspješno snimljeno!", poruke.Last())
-        Assert.AreEqual(1, CInt(Sql("SELECT COUNT(*) FROM djelatnicinaprojektu WHERE idprojekta = @p0 AND iddjelatnika = @p1", p2, ana)))
+        Assert.AreEqual(2400, CInt(Sql("SELECT [pred vidjenouKN] FROM djelatnicinaprojektu WHERE idprojekta = @p0 AND iddjelatnika = @p1", p2, ana)))
+        Assert.AreEqual(1500, CInt(Sql("SELECT [pred vidjenouKN] FROM djelatnicinaprojektu WHERE idprojekta = @p0 AND iddjelatnika = @p1", p2, ivo)))
+
+        Dim djelatnici = Function() p.DjelatnicinaprojektuDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells(2).Value)).ToArray()
+        Assert.AreEqual({ana, ivo}, djelatnici())
+        p.Dispose()
+        Modalni.Klik(a.Label5)
+        p = Otvoreni(Of Global.Dnevnik.projekt)()
+        Assert.AreEqual({ana, ivo}, djelatnici())
+    End Sub
+
+    <Test> Public Sub PlusUProjektuDodajeInvestitoraIDjelatnika()
+        DodajProjekt("P1", DodajInvestitora("Grad", ""), 100, 75, 0)
+        Dim a = OtvoriAdmin()
+        Modalni.Klik(a.Label5)
+        Dim p = Otvoreni(Of Global.Dnevnik.projekt)()
+
+        Modalni.Klik(p.Label1)
+        Dim i = Otvoreni(Of Global.Dnevnik.unosinvestitora)()
+        Modalni.Upisi(i.NazivTextBox, "Županija")
+        Modalni.Klik(i.Label11)
+        Assert.AreEqual(2, p.InvestitoriBindingSource.Count)
+
+        Modalni.Klik(p.Label3)
+        Dim u = Otvoreni(Of Global.Dnevnik.unoskorisnika)()
+        Modalni.Upisi(u.ImeiprezimeTextBox, "Marko Novak")
+        Modalni.Klik(u.Label11)
+        Assert.AreEqual(2, p.DjelatniciBindingSource.Count)
+        Assert.AreEqual("Projekt P1", p.NazivTextBox.Text)
     End Sub
 
     <Test> Public Sub DjelatniciSeUredjujuIDodaju()

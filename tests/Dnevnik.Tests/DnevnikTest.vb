@@ -81,8 +81,8 @@ Public MustInherit Class DnevnikTest
     End Function
 
     Protected Function DodajProjekt(ByVal broj As String, ByVal investitor As Integer, ByVal predvidjeno As Integer, ByVal limit As Integer, ByVal odradjeno As Integer, Optional ByVal aktivan As Boolean = True) As Integer
-        Sql("INSERT INTO projektiosnovna ([broj projekta], naziv, Investitor, datumpocetka, planiranikraj, predvbrojsati, limitisplativosti, " & _
-            "ukupnoodradjenihsati, aktivan) VALUES (@p0, @p1, @p2, @p3, @p3, @p4, @p5, @p6, @p7)", broj, "Projekt " & broj, investitor, Today, predvidjeno, limit, odradjeno, aktivan)
+        Sql("INSERT INTO projektiosnovna ([broj projekta], naziv, Investitor, datumpocetka, planiranikraj, stvarnikraj, predvbrojsati, limitisplativosti, " & _
+            "ukupnoodradjenihsati, aktivan) VALUES (@p0, @p1, @p2, @p3, @p3, @p3, @p4, @p5, @p6, @p7)", broj, "Projekt " & broj, investitor, Today, predvidjeno, limit, odradjeno, aktivan)
         Return CInt(Sql("SELECT MAX(ID) FROM projektiosnovna"))
     End Function
 
