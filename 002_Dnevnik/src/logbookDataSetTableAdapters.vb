@@ -86,24 +86,24 @@ Namespace logbookDataSetTableAdapters
                 For Each column As DataColumn In dataRows(0).Table.Columns
                     If column.ColumnName <> "ID" Then columns.Add(column)
                 Next
+                Dim insertSql As String = "INSERT INTO [" & Me.TableName & "] (" & String.Join(", ", columns.Select(Function(c) "[" & c.ColumnName & "]")) & _
+                                          ") VALUES (" & String.Join(", ", columns.Select(Function(c, i) "@p" & i)) & ")"
+                Dim updateSql As String = "UPDATE [" & Me.TableName & "] SET " & String.Join(", ", columns.Select(Function(c, i) "[" & c.ColumnName & "] = @p" & i)) & _
+                                          " WHERE ID = @p" & columns.Count
                 Using transaction As SqliteTransaction = connection.BeginTransaction()
                     For Each row As DataRow In dataRows
                         Dim values As New List(Of Object)
                         Dim sql As String
                         Select Case row.RowState
-                            Case DataRowState.Added
+                            Case DataRowState.Added, DataRowState.Modified
                                 For Each column As DataColumn In columns
                                     values.Add(row(column))
                                 Next
-                                sql = "INSERT INTO [" & Me.TableName & "] (" & String.Join(", ", columns.Select(Function(c) "[" & c.ColumnName & "]")) & _
-                                      ") VALUES (" & String.Join(", ", columns.Select(Function(c, i) "@p" & i)) & ")"
-                            Case DataRowState.Modified
-                                For Each column As DataColumn In columns
-                                    values.Add(row(column))
-                                Next
-                                values.Add(row("ID", DataRowVersion.Original))
-                                sql = "UPDATE [" & Me.TableName & "] SET " & String.Join(", ", columns.Select(Function(c, i) "[" & c.ColumnName & "] = @p" & i)) & _
-                                      " WHERE ID = @p" & columns.Count
+                                sql = insertSql
+                                If row.RowState = DataRowState.Modified Then
+                                    values.Add(row("ID", DataRowVersion.Original))
+                                    sql = updateSql
+                                End If
                             Case DataRowState.Deleted
                                 values.Add(row("ID", DataRowVersion.Original))
                                 sql = "DELETE FROM [" & Me.TableName & "] WHERE ID = @p0"
