@@ -83,12 +83,11 @@ Public Class Form1
 
                 If ad >= datupisa Then
 
-                    My.Settings.zakljucano = 1
-                    My.Settings.Save()
-
                     Dim journal As Integer = Sati2TableAdapter1.statuspobrojulicence(brojdiska)
 
                     If journal = 0 Then
+                        My.Settings.zakljucano = 1
+                        My.Settings.Save()
                         Dim a As New Dnevnik.Aktivacija
                         a.Show()
                         Me.Close()
@@ -149,12 +148,11 @@ Public Class Form1
 
                     If ad >= datupisa Then
 
-                        My.Settings.zakljucano = 1
-                        My.Settings.Save()
-
                         Dim journal As Integer = Sati2TableAdapter1.statuspobrojulicence(brojdiska)
 
                         If journal = 0 Then
+                            My.Settings.zakljucano = 1
+                            My.Settings.Save()
                             Dim a As New Dnevnik.Aktivacija
                             a.Show()
                             Me.Close()

@@ -1,7 +1,8 @@
 '''<summary>
 '''The table adapters of logbookDataSet. SQLite (Mono.Data.Sqlite) stands in for the Access engine:
-'''the connection string is My.Settings.logbookConnectionString, whose "Provider=...;" part SQLite
-'''ignores. Every query takes its values as parameters.
+'''the connection string is the program's connectionStrings entry that DatabaseSetup writes, else
+'''My.Settings.logbookConnectionString; SQLite ignores its "Provider=...;" part. Every query takes
+'''its values as parameters.
 '''</summary>
 Namespace logbookDataSetTableAdapters
 
@@ -34,6 +35,12 @@ Namespace logbookDataSetTableAdapters
             End Get
         End Property
 
+        '''<summary>Mono's settings provider never reads the connectionStrings entry, only the setting's default.</summary>
+        Protected Shared Function NewConnection() As SqliteConnection
+            Dim entry = System.Configuration.ConfigurationManager.ConnectionStrings("Dnevnik.My.MySettings.logbookConnectionString")
+            Return New SqliteConnection(If(entry Is Nothing, My.Settings.logbookConnectionString, entry.ConnectionString))
+        End Function
+
         Protected Shared Function NewCommand(ByVal connection As SqliteConnection, ByVal sql As String, ByVal values() As Object) As SqliteCommand
             Dim command As New SqliteCommand(sql, connection)
             For i As Integer = 0 To values.Length - 1
@@ -43,7 +50,7 @@ Namespace logbookDataSetTableAdapters
         End Function
 
         Protected Function FillBy(ByVal dataTable As DataTable, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-            Using connection As New SqliteConnection(My.Settings.logbookConnectionString)
+            Using connection As SqliteConnection = NewConnection()
                 Using adapter As New SqliteDataAdapter(NewCommand(connection, sql, values))
                     If Me.ClearBeforeFill Then dataTable.Clear()
                     Return adapter.Fill(dataTable)
@@ -53,7 +60,7 @@ Namespace logbookDataSetTableAdapters
 
         '''<summary>The first column of the first row, or Nothing where there is none or it is NULL.</summary>
         Protected Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
-            Using connection As New SqliteConnection(My.Settings.logbookConnectionString)
+            Using connection As SqliteConnection = NewConnection()
                 connection.Open()
                 Dim value As Object = NewCommand(connection, sql, values).ExecuteScalar()
                 If value Is DBNull.Value Then Return Nothing
@@ -62,7 +69,7 @@ Namespace logbookDataSetTableAdapters
         End Function
 
         Protected Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-            Using connection As New SqliteConnection(My.Settings.logbookConnectionString)
+            Using connection As SqliteConnection = NewConnection()
                 connection.Open()
                 Return NewCommand(connection, sql, values).ExecuteNonQuery()
             End Using
@@ -80,7 +87,7 @@ Namespace logbookDataSetTableAdapters
         Public Overridable Function Update(ByVal dataRows() As DataRow) As Integer
             Dim count As Integer = 0
             If dataRows.Length = 0 Then Return 0
-            Using connection As New SqliteConnection(My.Settings.logbookConnectionString)
+            Using connection As SqliteConnection = NewConnection()
                 connection.Open()
                 Dim columns As New List(Of DataColumn)
                 For Each column As DataColumn In dataRows(0).Table.Columns

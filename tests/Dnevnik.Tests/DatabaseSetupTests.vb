@@ -38,6 +38,19 @@ Public Class DatabaseSetupTests
         Assert.That(Veza(), [Is].EqualTo("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & baza))
         Assert.That(m.Poruke.Last(), [Is].EqualTo("Putanja do baze podešena! Molimo ponovno pokrenite program Dnevnik rada!"))
         Assert.That(f.IsDisposed, [Is].True)
+
+        ' Dnevnik, started with that config, reads the chosen database (Administrator and one more).
+        Using veza As New SqliteConnection("Data Source=" & baza)
+            veza.Open()
+            Dim sql As String = File.ReadAllText(Path.Combine(TestContext.CurrentContext.TestDirectory, "logbook.sql"))
+            Call New SqliteCommand(sql & "INSERT INTO djelatnici (Imeiprezime) VALUES ('Ana');", veza).ExecuteNonQuery()
+        End Using
+        Dim dnevnik = AppDomain.CreateDomain("Dnevnik", Nothing, New AppDomainSetup With {
+            .ApplicationBase = TestContext.CurrentContext.TestDirectory, .ConfigurationFile = Path.Combine(mapa, "Dnevnik.exe.config")})
+        Dim djelatnici = CType(dnevnik.CreateInstanceAndUnwrap("Dnevnik", GetType(Global.Dnevnik.logbookDataSetTableAdapters.djelatniciTableAdapter).FullName), 
+                               Global.Dnevnik.logbookDataSetTableAdapters.djelatniciTableAdapter)
+        Assert.That(CInt(djelatnici.izbrojidjelatnike()), [Is].EqualTo(2))
+        AppDomain.Unload(dnevnik)
     End Sub
 
     <Test> Public Sub OdustajanjeOstavljaKonfiguraciju()

@@ -72,7 +72,14 @@ Public Class PrijavaTests
     <Test> Public Sub IstekliProbniRokZakljucavaProgramIOtvaraAktivaciju()
         Prijava("Administrator", "admin")
         Dim serijski As String = CStr(Sql("SELECT brojwin FROM sati2"))
-        Sql("UPDATE sati2 SET datumi = @p0", Today)
+        Sql("UPDATE sati2 SET datumi = @p0, sta = 1", Today)
+        ZatvoriSve()
+
+        ' A licensed machine past its trial date logs in and stays unlocked.
+        Console.WriteLine("DBG " & String.Join("|", Prijava("Administrator", "admin")) & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & f.IsDisposed)))
+        Assert.IsNotNull(Otvoreni(Of Global.Dnevnik.admin)())
+        Assert.AreEqual(0, Postavke.zakljucano)
+        Sql("UPDATE sati2 SET sta = 0")
         ZatvoriSve()
 
         Prijava("Administrator", "admin")
