@@ -349,6 +349,7 @@ Partial Class admin
         Me.ProjektiosnovnaDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.ProjektiosnovnaDataGridView.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.ProjektiosnovnaDataGridView.Name = "ProjektiosnovnaDataGridView"
+        Me.ProjektiosnovnaDataGridView.ReadOnly = True
         DataGridViewCellStyle16.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle16.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle16.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
@@ -1074,6 +1075,7 @@ Partial Class admin
         Me.ObavijestinacekanjuDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ObavijestinacekanjuDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.ObavijestinacekanjuDataGridView.Name = "ObavijestinacekanjuDataGridView"
+        Me.ObavijestinacekanjuDataGridView.ReadOnly = True
         Me.ObavijestinacekanjuDataGridView.RowHeadersVisible = False
         DataGridViewCellStyle14.SelectionBackColor = System.Drawing.Color.LightSteelBlue
         Me.ObavijestinacekanjuDataGridView.RowsDefaultCellStyle = DataGridViewCellStyle14

@@ -38,7 +38,7 @@ Public Class admin
         End If
 
     End Sub
-    Private Sub ProjektiosnovnaDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProjektiosnovnaDataGridView.CellContentDoubleClick
+    Private Sub ProjektiosnovnaDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProjektiosnovnaDataGridView.CellDoubleClick
         Dim otvoriprojekti As Integer
 
         'postavi u settings instancu koji je projekti izabran
@@ -51,8 +51,9 @@ Public Class admin
         Dim Planiranikraj As Decimal
         Dim Stvarnikraj As Decimal
         Dim odnosdatum As Decimal
-        'provjeri da li se radi o statusnoj vrijednosti 
-        If e.ColumnIndex = 9 Then
+        'provjeri da li se radi o statusnoj vrijednosti; svjetlo se postavlja jednom po retku, jer Mono
+        'nakon svake promjene vrijednosti ćelije iznova iscrtava cijelu tablicu
+        If e.ColumnIndex = 9 AndAlso ProjektiosnovnaDataGridView.Item(10, e.RowIndex).Value Is Nothing Then
             'provjeri da li je planirani kraj manji ili veći od stvarnog kraja
             Try
                 Planiranikraj = ProjektiosnovnaDataGridView.Item(7, e.RowIndex).Value
@@ -65,10 +66,10 @@ Public Class admin
                 If (odnosdatum) < limit Then
                     ProjektiosnovnaDataGridView.Item(10, e.RowIndex).Value = My.Resources.green
                 End If
-                If (odnosdatum > limit) And (Stvarnikraj <= Planiranikraj) Then
+                If (odnosdatum >= limit) And (Stvarnikraj <= Planiranikraj) Then
                     ProjektiosnovnaDataGridView.Item(10, e.RowIndex).Value = My.Resources.yellow
                 End If
-                If (odnosdatum > limit) And (Stvarnikraj > Planiranikraj) Then
+                If (odnosdatum >= limit) And (Stvarnikraj > Planiranikraj) Then
                     ProjektiosnovnaDataGridView.Item(10, e.RowIndex).Value = My.Resources.red
                 End If
             Catch ex As Exception
@@ -142,6 +143,7 @@ Public Class admin
     End Sub
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
         'OSVJEZI LISTU INVESTITORA
+        Me.InvestitoriDataGridView.EndEdit()
         Me.InvestitoriBindingSource.EndEdit()
         Me.InvestitoriTableAdapter.Update(Me.LogbookDataSet.investitori)
         Me.InvestitoriTableAdapter.Fill(Me.LogbookDataSet.investitori)
@@ -149,6 +151,7 @@ Public Class admin
         Label11.ForeColor = Color.DimGray
     End Sub
     Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
+        Me.DjelatniciDataGridView.EndEdit()
         Me.DjelatniciBindingSource.EndEdit()
         Me.DjelatniciTableAdapter.Update(Me.LogbookDataSet.djelatnici)
         Me.DjelatniciTableAdapter.Fill(Me.LogbookDataSet.djelatnici)
@@ -358,7 +361,7 @@ Public Class admin
 
     End Sub
 
-    Private Sub ObavijestinacekanjuDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ObavijestinacekanjuDataGridView.CellContentDoubleClick
+    Private Sub ObavijestinacekanjuDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ObavijestinacekanjuDataGridView.CellDoubleClick
         'PREGLED SADRŽAJA OBAVIJESTI 
         Dim izabranaobavijest As Integer
 

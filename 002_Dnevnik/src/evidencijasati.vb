@@ -15,6 +15,9 @@ Public Class evidencijasati
             MsgBox("Izaberite projekt!")
             Exit Sub
         End If
+        'sati i djelatnici projekta iznova iz baze, sa satima koje su u međuvremenu upisali drugi
+        Me.RedovnisatiTableAdapter.Fill(Me.LogbookDataSet.redovnisati)
+        Me.DjelatnicinaprojektuTableAdapter.Fill(Me.LogbookDataSet.djelatnicinaprojektu)
         Dim projekt As logbookDataSet.projektiosnovnaRow = LogbookDataSet.projektiosnovna.FindByID(ProjektComboBox.SelectedValue)
         LogbookDataSet.redovnisati.AddredovnisatiRow(My.Settings.Prijavljenikorisnik, Val(RedovnisatiTextBox.Text), OpisTextBox.Text, _
                                                      DatumDateTimePicker.Value.Date, projekt, Val(PrekovremenisatiTextBox.Text))

@@ -16,7 +16,7 @@ Public Class noviprojekt
     End Sub
 
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.ProjektiosnovnaBindingSource.EndEdit()
         Me.ProjektiosnovnaTableAdapter.Update(Me.LogbookDataSet.projektiosnovna)
         Me.Close()

@@ -35,10 +35,10 @@ Public Class projekt
             If postotakodradjenih < maksimalno Then
                 PictureBox1.BackgroundImage = My.Resources.greenbg
             End If
-            If postotakodradjenih > maksimalno And ukupnoodradjenih <= predvidjenbrojsati Then
+            If postotakodradjenih >= maksimalno And ukupnoodradjenih <= predvidjenbrojsati Then
                 PictureBox1.BackgroundImage = My.Resources.yellowbg
             End If
-            If postotakodradjenih > maksimalno And ukupnoodradjenih > predvidjenbrojsati Then
+            If postotakodradjenih >= maksimalno And ukupnoodradjenih > predvidjenbrojsati Then
                 PictureBox1.BackgroundImage = My.Resources.redbg
             End If
         Catch ex As Exception
@@ -86,9 +86,10 @@ Public Class projekt
             MsgBox("Vrijeme po djelatnicima se ne poklapa sa ukupnim vremenom za projekt. Molimo provjerite stavke! Ukupno vrijeme za projekt je " & utvrdjenbrojsati & " h" & ", a za djelatnike je ukupno upisano " & brojutrosenihsati & "h")
         End If
         Try
-            ' Validate and EndEdit push pending edits into the dataset before UpdateAll; any
-            ' failure is swallowed and the success message is skipped.
-            Me.Validate()
+            ' ValidateChildren and EndEdit push pending edits into the dataset before UpdateAll; any
+            ' failure is swallowed and the success message is skipped. Mono stops at the first field it
+            ' can't parse back, such as the disabled totals, so only the enabled fields are validated.
+            Me.ValidateChildren(ValidationConstraints.Enabled)
             Me.ProjektiosnovnaBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.LogbookDataSet)
             ' Under Mono a bound grid with a current cell loses its rows when its list is filled again.
@@ -115,7 +116,10 @@ Public Class projekt
         unosinvestitora.Show()
     End Sub
     Public Sub osvjeziinvestitore()
+        ' Under Mono a combo loses its choice when its list is filled again, and would save none.
+        Dim investitor As Object = InvestitorComboBox.SelectedValue
         Me.InvestitoriTableAdapter.Fill(Me.LogbookDataSet.investitori)
+        InvestitorComboBox.SelectedValue = investitor
     End Sub
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
@@ -123,6 +127,8 @@ Public Class projekt
     End Sub
 
     Public Sub osvjezidjelatnike()
+        Dim voditelj As Object = VoditeljprojektaComboBox.SelectedValue
         Me.DjelatniciTableAdapter.Fill(Me.LogbookDataSet.djelatnici)
+        VoditeljprojektaComboBox.SelectedValue = voditelj
     End Sub
 End Class

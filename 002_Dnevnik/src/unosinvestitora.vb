@@ -16,6 +16,7 @@ Public Class unosinvestitora
   
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
         ' Commits the pending row first, or Update will not send it.
+        Me.ValidateChildren()
         Me.InvestitoriBindingSource.EndEdit()
         Me.InvestitoriTableAdapter.Update(Me.LogbookDataSet.investitori)
         admin.osvjeziinvestitore()

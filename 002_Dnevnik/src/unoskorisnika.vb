@@ -8,10 +8,13 @@ Public Class unoskorisnika
 
     Private Sub unoskorisnika_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DjelatniciBindingSource.AddNew()
+        ' Mono can't turn an empty Kategorija into a number (.NET gives DBNull), and then keeps the window open.
+        AddHandler KategorijaTextBox.DataBindings("Text").Parse, Sub(s, ev) If ev.Value = "" Then ev.Value = DBNull.Value
 
     End Sub
 
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
+        Me.ValidateChildren()
         Me.DjelatniciBindingSource.EndEdit()
         Me.DjelatniciTableAdapter.Update(Me.LogbookDataSet.djelatnici)
         admin.osvjezidjelatnike()

@@ -28,13 +28,24 @@ Public Class AdminTests
         Assert.IsTrue(a.Label22.Visible)
     End Sub
 
+    <Test> Public Sub SvjetloNaSamojGraniciJeZuto()
+        DodajProjekt("P1", DodajInvestitora("Grad", ""), 100, 75, 75)
+        Dim a = OtvoriAdmin()
+        Dim r = a.ProjektiosnovnaDataGridView.Rows(0)
+        Dim x = r.Cells(9).FormattedValue
+        Assert.AreEqual(Color.Yellow.ToArgb(), Boja(r.Cells(10).Value).ToArgb())
+        Modalni.Klik(a.Label5)
+        Assert.AreEqual(Color.Yellow.ToArgb(), Boja(Otvoreni(Of Global.Dnevnik.projekt)().PictureBox1.BackgroundImage).ToArgb())
+    End Sub
+
     <Test> Public Sub BrisanjeProjektaTrazPotvrduIMakneGaSPopisa()
         Dim inv As Integer = DodajInvestitora("Grad", "")
         DodajProjekt("P1", inv, 100, 75, 0)
         Dim p2 As Integer = DodajProjekt("P2", inv, 100, 75, 0)
         Dim a = OtvoriAdmin()
-        a.ProjektiosnovnaDataGridView.ClearSelection()
-        a.ProjektiosnovnaDataGridView.Rows(1).Selected = True
+        Modalni.KlikNaCeliju(a.ProjektiosnovnaDataGridView, 2, 1)
+        Modalni.KlikNaCeliju(a.ProjektiosnovnaDataGridView, 2, 1)
+        Assert.IsFalse(a.ProjektiosnovnaDataGridView.IsCurrentCellInEditMode)
 
         Modalni.Pokreni(Sub() a.ObrišiIzabraniprojektToolStripMenuItem.PerformClick(), DialogResult.No)
         Assert.AreEqual(2, a.ProjektiosnovnaDataGridView.Rows.Count)
@@ -53,8 +64,8 @@ Public Class AdminTests
         Modalni.Upisi(n.NazivTextBox, "Vrtić")
         n.InvestitorComboBox.SelectedValue = inv
         Modalni.Upisi(n.PredvbrojsatiTextBox, "300")
-        Modalni.Upisi(n.LimitisplativostiTextBox, "80")
         n.VoditeljprojektaComboBox.SelectedValue = 1
+        n.LimitisplativostiTextBox.Text = "80"
         Modalni.Klik(n.Label11)
         Assert.IsTrue(n.IsDisposed)
 
@@ -62,6 +73,7 @@ Public Class AdminTests
         Dim r = a.ProjektiosnovnaDataGridView.Rows.Cast(Of DataGridViewRow).Single()
         Assert.AreEqual("2026-07", r.Cells(1).Value)
         Assert.AreEqual(300, r.Cells(7).Value)
+        Assert.AreEqual(80, r.Cells(8).Value)
         Assert.AreEqual(inv, CInt(Sql("SELECT Investitor FROM projektiosnovna WHERE naziv = 'Vrtić' AND aktivan")))
         r.Selected = True
         Modalni.Klik(a.Label5)
@@ -83,9 +95,7 @@ Public Class AdminTests
         Sql("INSERT INTO djelatnicinaprojektu (idprojekta, iddjelatnika, vrijednostsatarada, predvidjenbrojsati) VALUES (@p0, @p1, 40, 60)", p2, ana)
         Sql("INSERT INTO obavijesti (idprojekta, korisnik, tekstporuke, poslano, datum) VALUES (@p0, 1, 'Poslano', 'Grad', @p1)", p2, Today)
         Dim a = OtvoriAdmin()
-        a.ProjektiosnovnaDataGridView.ClearSelection()
-        a.ProjektiosnovnaDataGridView.Rows(1).Selected = True
-        Modalni.Klik(a.Label5)
+        Modalni.KlikNaCeliju(a.ProjektiosnovnaDataGridView, 2, 1, dvaput:=True)
 
         Dim p = Otvoreni(Of Global.Dnevnik.projekt)()
         Assert.AreEqual({"Projekt P2", "P2", "100"}, {p.NazivTextBox.Text, p.Broj_projektaTextBox.Text, p.PredvbrojsatiTextBox.Text})
@@ -99,9 +109,11 @@ Public Class AdminTests
         novi("vrijednostsatarada") = 50
         novi("predvidjenbrojsati") = 30
         novi.EndEdit()
+        p.PredvbrojsatiTextBox.Text = "80"
         Dim poruke = Modalni.Pokreni(Sub() Modalni.Klik(p.Label2)).Poruke
         Assert.That(poruke(0), Does.StartWith("Vrijeme po djelatnicima se ne poklapa"))
-        Assert.That(poruke(0), Does.EndWith("je 100 h, a za djelatnike je ukupno upisano 90h"))
+        Assert.That(poruke(0), Does.EndWith("je 80 h, a za djelatnike je ukupno upisano 90h"))
+        Assert.AreEqual(80, CInt(Sql("SELECT predvbrojsati FROM projektiosnovna WHERE ID = @p0", p2)))
         Assert.AreEqual("Uspješno snimljeno!", poruke.Last())
         Assert.AreEqual(2400, CInt(Sql("SELECT [pred vidjenouKN] FROM djelatnicinaprojektu WHERE idprojekta = @p0 AND iddjelatnika = @p1", p2, ana)))
         Assert.AreEqual(1500, CInt(Sql("SELECT [pred vidjenouKN] FROM djelatnicinaprojektu WHERE idprojekta = @p0 AND iddjelatnika = @p1", p2, ivo)))
@@ -115,7 +127,9 @@ Public Class AdminTests
     End Sub
 
     <Test> Public Sub PlusUProjektuDodajeInvestitoraIDjelatnika()
-        DodajProjekt("P1", DodajInvestitora("Grad", ""), 100, 75, 0)
+        Dim inv As Integer = DodajInvestitora("Grad", "")
+        DodajProjekt("P1", inv, 100, 75, 0)
+        Sql("UPDATE projektiosnovna SET Voditeljprojekta = 1")
         Dim a = OtvoriAdmin()
         Modalni.Klik(a.Label5)
         Dim p = Otvoreni(Of Global.Dnevnik.projekt)()
@@ -125,11 +139,14 @@ Public Class AdminTests
         Modalni.Upisi(i.NazivTextBox, "Županija")
         Modalni.Klik(i.Label11)
         Assert.AreEqual(2, p.InvestitoriBindingSource.Count)
+        Assert.AreEqual(inv, p.InvestitorComboBox.SelectedValue)
 
         Modalni.Klik(p.Label3)
         Dim u = Otvoreni(Of Global.Dnevnik.unoskorisnika)()
-        Modalni.Upisi(u.ImeiprezimeTextBox, "Marko Novak")
+        u.ImeiprezimeTextBox.Text = "Marko Novak"
         Modalni.Klik(u.Label11)
+        Assert.IsTrue(u.IsDisposed)
+        Assert.AreEqual(1, p.VoditeljprojektaComboBox.SelectedValue)
         Assert.AreEqual(2, p.DjelatniciBindingSource.Count)
         Assert.AreEqual("Projekt P1", p.NazivTextBox.Text)
     End Sub
@@ -137,15 +154,16 @@ Public Class AdminTests
     <Test> Public Sub DjelatniciSeUredjujuIDodaju()
         Dim a = OtvoriAdmin()
         Modalni.Klik(a.Label2)
-        a.LogbookDataSet.djelatnici(0).Email = "ured@biro.hr"
+        Modalni.UpisiUCeliju(a.DjelatniciDataGridView, 3, 0, "ured@biro.hr")
         Modalni.Pokreni(Sub() Modalni.Klik(a.Label8))
         Assert.AreEqual("ured@biro.hr", Sql("SELECT Email FROM djelatnici WHERE ID = 1"))
+        Assert.AreEqual("ured@biro.hr", a.DjelatniciDataGridView(3, 0).Value)
 
         Modalni.Klik(a.Label4)
         Dim u = Otvoreni(Of Global.Dnevnik.unoskorisnika)()
         Modalni.Upisi(u.ImeiprezimeTextBox, "Marko Novak")
         Modalni.Upisi(u.KategorijaTextBox, "2")
-        Modalni.Upisi(u.LozinkaTextBox, "marko")
+        u.LozinkaTextBox.Text = "marko"
         Modalni.Klik(u.Label11)
         Assert.IsTrue(u.IsDisposed)
         Assert.IsTrue(a.LogbookDataSet.djelatnici.Any(Function(d) d.Imeiprezime = "Marko Novak"))
@@ -159,18 +177,20 @@ Public Class AdminTests
         DodajInvestitora("Grad", "")
         Dim a = OtvoriAdmin()
         Modalni.Klik(a.Label2)
-        a.LogbookDataSet.investitori(0).Email = "grad@grad.hr"
+        Modalni.UpisiUCeliju(a.InvestitoriDataGridView, 6, 0, "grad@grad.hr")
         Modalni.Pokreni(Sub() Modalni.Klik(a.Label11))
         Assert.AreEqual("grad@grad.hr", Sql("SELECT Email FROM investitori"))
+        Assert.AreEqual("grad@grad.hr", a.InvestitoriDataGridView(6, 0).Value)
 
         Modalni.Klik(a.Label7)
         Dim u = Otvoreni(Of Global.Dnevnik.unosinvestitora)()
         Modalni.Upisi(u.NazivTextBox, "Županija")
         Modalni.Pokreni(Sub() Modalni.Klik(u.Label7), DialogResult.No)
         Assert.IsFalse(u.IsDisposed)
+        u.EmailTextBox.Text = "ured@zupanija.hr"
         Modalni.Klik(u.Label11)
         Assert.AreEqual(2, a.LogbookDataSet.investitori.Count)
-        Assert.AreEqual(1, CInt(Sql("SELECT COUNT(*) FROM investitori WHERE Naziv = 'Županija'")))
+        Assert.AreEqual(1, CInt(Sql("SELECT COUNT(*) FROM investitori WHERE Naziv = 'Županija' AND Email = 'ured@zupanija.hr'")))
 
         Modalni.Klik(a.Label7)
         u = Otvoreni(Of Global.Dnevnik.unosinvestitora)()

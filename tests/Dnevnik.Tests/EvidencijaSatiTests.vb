@@ -32,4 +32,28 @@ Public Class EvidencijaSatiTests
         Assert.AreEqual(1, CInt(Sql("SELECT COUNT(*) FROM obavijestinacekanju WHERE idprojekta = @p0 AND korisnik = @p1 AND tekstporuke = 'Nacrt je gotov.' AND poslano = 'Grad'", pa, ana)))
         Assert.AreEqual(Today, CDate(Sql("SELECT datum FROM obavijestinacekanju")).Date)
     End Sub
+
+    <Test> Public Sub DvaOtvorenaUpisaSatiNeGubeTudjeSate()
+        Dim pa As Integer = DodajProjekt("A", DodajInvestitora("Grad", ""), 100, 75, 0)
+        Dim ana As Integer = Djelatnik("Ana", 2, "ana")
+        Dim ivo As Integer = Djelatnik("Ivo", 2, "ivo")
+        Sql("INSERT INTO djelatnicinaprojektu (idprojekta, iddjelatnika, vrijednostsatarada, predvidjenbrojsati) VALUES (@p0, @p1, 10, 50), (@p0, @p2, 10, 50)", pa, ana, ivo)
+        Prijava("Ana", "ana")
+        Dim anin = Otvoreni(Of Global.Dnevnik.evidencijasati)()
+        Postavke.Prijavljenikorisnik = ivo
+        Dim ivin As New Global.Dnevnik.evidencijasati()
+        ivin.Show()
+
+        ivin.ProjektComboBox.SelectedValue = pa
+        ivin.RedovnisatiTextBox.Text = "8"
+        Modalni.Pokreni(Sub() Modalni.Klik(ivin.Label11))
+        Postavke.Prijavljenikorisnik = ana
+        anin.ProjektComboBox.SelectedValue = pa
+        anin.RedovnisatiTextBox.Text = "5"
+        Modalni.Pokreni(Sub() Modalni.Klik(anin.Label11))
+
+        Assert.AreEqual(13, CInt(Sql("SELECT ukupnoodradjenihsati FROM projektiosnovna")))
+        Assert.AreEqual(5, CInt(Sql("SELECT odradjenoukupnosati FROM djelatnicinaprojektu WHERE iddjelatnika = @p0", ana)))
+        Assert.AreEqual(8, CInt(Sql("SELECT odradjenoukupnosati FROM djelatnicinaprojektu WHERE iddjelatnika = @p0", ivo)))
+    End Sub
 End Class

@@ -78,6 +78,23 @@ Public Class Modalni
         Next
     End Sub
 
+    ''' <summary>Types into a grid's cell, as the keyboard does, and leaves the edit open.</summary>
+    Public Shared Sub UpisiUCeliju(ByVal g As DataGridView, ByVal stupac As Integer, ByVal redak As Integer, ByVal tekst As String)
+        g.CurrentCell = g(stupac, redak)
+        g.BeginEdit(True)
+        g.EditingControl.Text = tekst
+    End Sub
+
+    ''' <summary>A mouse click on a grid's cell, or a double click, as the mouse gives it.</summary>
+    Public Shared Sub KlikNaCeliju(ByVal g As DataGridView, ByVal stupac As Integer, ByVal redak As Integer, Optional ByVal dvaput As Boolean = False)
+        Dim r = g.GetCellDisplayRectangle(stupac, redak, False)
+        Dim m As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each dogadjaj In If(dvaput, {"OnMouseDown", "OnMouseUp", "OnMouseDown", "OnDoubleClick", "OnMouseUp"}, {"OnMouseDown", "OnMouseUp"})
+            Cursor.Position = g.PointToScreen(m.Location)
+            GetType(DataGridView).GetMethod(dogadjaj, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {If(dogadjaj = "OnDoubleClick", EventArgs.Empty, m)})
+        Next
+    End Sub
+
     ''' <summary>A click on a control, as the mouse gives it (Labels serve as buttons here).</summary>
     Public Shared Sub Klik(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

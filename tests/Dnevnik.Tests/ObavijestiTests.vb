@@ -72,7 +72,7 @@ Public Class ObavijestiTests
 
     <Test> Public Sub PregledBriseObavijest()
         Dim a = Pripremi("grad@grad.hr", "ured@biro.hr")
-        a.OtvoriObavijestToolStripMenuItem.PerformClick()
+        Modalni.KlikNaCeliju(a.ObavijestinacekanjuDataGridView, 3, 0, dvaput:=True)
         Dim p = Otvoreni(Of Global.Dnevnik.Pregledobavijestinacekanju)()
         Assert.AreEqual("Obrisano!", Modalni.Pokreni(Sub() Modalni.Klik(p.Label2), DialogResult.Yes).Poruke.Last())
         Assert.AreEqual(0, CInt(Sql("SELECT COUNT(*) FROM obavijestinacekanju")))
