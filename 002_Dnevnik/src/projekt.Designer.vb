@@ -433,6 +433,7 @@ Partial Class projekt
         '
         'DjelatnicinaprojektuDataGridView
         '
+        Me.DjelatnicinaprojektuDataGridView.AllowUserToAddRows = False
         Me.DjelatnicinaprojektuDataGridView.AutoGenerateColumns = False
         Me.DjelatnicinaprojektuDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DjelatnicinaprojektuDataGridView.BackgroundColor = System.Drawing.Color.WhiteSmoke
@@ -440,7 +441,7 @@ Partial Class projekt
         Me.DjelatnicinaprojektuDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
         Me.DjelatnicinaprojektuDataGridView.DataSource = Me.DjelatnicinaprojektuBindingSource
         Me.DjelatnicinaprojektuDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DjelatnicinaprojektuDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
+        Me.DjelatnicinaprojektuDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnKeystrokeOrF2
         Me.DjelatnicinaprojektuDataGridView.Location = New System.Drawing.Point(3, 21)
         Me.DjelatnicinaprojektuDataGridView.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.DjelatnicinaprojektuDataGridView.Name = "DjelatnicinaprojektuDataGridView"
@@ -470,7 +471,7 @@ Partial Class projekt
         'DataGridViewTextBoxColumn3
         '
         Me.DataGridViewTextBoxColumn3.DataPropertyName = "iddjelatnika"
-        Me.DataGridViewTextBoxColumn3.DataSource = Me.DjelatniciBindingSource
+        Me.DataGridViewTextBoxColumn3.DataSource = Me.LogbookDataSet.djelatnici
         Me.DataGridViewTextBoxColumn3.DisplayMember = "Imeiprezime"
         Me.DataGridViewTextBoxColumn3.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.Nothing
         Me.DataGridViewTextBoxColumn3.HeaderText = "Djelatnik"

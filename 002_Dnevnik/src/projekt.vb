@@ -58,6 +58,13 @@ Public Class projekt
         Dim vrijednostsatirada As Decimal
         Dim predvidjenbrojsati As Decimal
         Dim ukupnovrijednostukn As Decimal
+        ' The blank row for the next employee, and any row left without an employee, are not saved.
+        DjelatnicinaprojektuDataGridView.EndEdit()
+        DjelatnicinaprojektuDataGridView.CurrentCell = Nothing
+        DjelatnicinaprojektuBindingSource.EndEdit()
+        For Each r As DataRow In LogbookDataSet.djelatnicinaprojektu.Select("iddjelatnika IS NULL", "", DataViewRowState.Added)
+            r.Delete()
+        Next
         For Each r As DataGridViewRow In DjelatnicinaprojektuDataGridView.Rows
             Try
                 ' Cells are read by index: 3, 4 and 5 are hour rate, planned hours and planned
@@ -104,8 +111,46 @@ Public Class projekt
     End Sub
 
     Private Sub povezitablice()
+        dodajprazanredak()
         Me.DjelatnicinaprojektuDataGridView.DataSource = Me.DjelatnicinaprojektuBindingSource
         Me.ObavijestiDataGridView.DataSource = Me.ObavijestiBindingSource
+    End Sub
+
+    ' Mono's combo cell can't turn the chosen name back into iddjelatnika: the employee chosen from the
+    ' list goes into the cell and the edit ends there; an edit left without a choice is dropped.
+    Private Sub DjelatnicinaprojektuDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DjelatnicinaprojektuDataGridView.EditingControlShowing
+        Dim izbor As ComboBox = TryCast(e.Control, ComboBox)
+        If izbor Is Nothing Then Exit Sub
+        izbor.SelectedIndex = -1
+        izbor.SelectedValue = DjelatnicinaprojektuDataGridView.CurrentCell.Value
+        RemoveHandler izbor.SelectionChangeCommitted, AddressOf izabranjedjelatnik
+        AddHandler izbor.SelectionChangeCommitted, AddressOf izabranjedjelatnik
+    End Sub
+
+    Private Sub izabranjedjelatnik(ByVal sender As Object, ByVal e As EventArgs)
+        Dim djelatnik As Object = CType(sender, ComboBox).SelectedValue
+        BeginInvoke(New Action(Sub()
+                                   Dim celija As DataGridViewCell = DjelatnicinaprojektuDataGridView.CurrentCell
+                                   DjelatnicinaprojektuDataGridView.CancelEdit()
+                                   DjelatnicinaprojektuDataGridView.Focus()
+                                   celija.Value = djelatnik
+                                   If celija.RowIndex = DjelatnicinaprojektuDataGridView.RowCount - 1 Then
+                                       Label2.ForeColor = Color.Red
+                                       dodajprazanredak()
+                                   End If
+                               End Sub))
+    End Sub
+
+    ' Mono's DataGridView can't add rows through its own new row: the last row of the list is a blank
+    ' row of the project instead, and choosing its employee puts another one after it.
+    Private Sub dodajprazanredak()
+        Dim redak As logbookDataSet.djelatnicinaprojektuRow = LogbookDataSet.djelatnicinaprojektu.NewdjelatnicinaprojektuRow()
+        redak.idprojekta = My.Settings.izabraniprojekt
+        LogbookDataSet.djelatnicinaprojektu.AdddjelatnicinaprojektuRow(redak)
+    End Sub
+
+    Private Sub DjelatnicinaprojektuDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DjelatnicinaprojektuDataGridView.DataError
+        If TypeOf DjelatnicinaprojektuDataGridView.EditingControl Is ComboBox Then DjelatnicinaprojektuDataGridView.CancelEdit()
     End Sub
 
     Private Sub DjelatnicinaprojektuDataGridView_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DjelatnicinaprojektuDataGridView.UserAddedRow

@@ -93,6 +93,7 @@ Public Class AdminTests
         Dim ana As Integer = Djelatnik("Ana", 2, "a")
         Dim ivo As Integer = Djelatnik("Ivo", 2, "i")
         Sql("INSERT INTO djelatnicinaprojektu (idprojekta, iddjelatnika, vrijednostsatarada, predvidjenbrojsati) VALUES (@p0, @p1, 40, 60)", p2, ana)
+        Sql("UPDATE projektiosnovna SET Voditeljprojekta = 1")
         Sql("INSERT INTO obavijesti (idprojekta, korisnik, tekstporuke, poslano, datum) VALUES (@p0, 1, 'Poslano', 'Grad', @p1)", p2, Today)
         Dim a = OtvoriAdmin()
         Modalni.KlikNaCeliju(a.ProjektiosnovnaDataGridView, 2, 1, dvaput:=True)
@@ -103,12 +104,13 @@ Public Class AdminTests
         Assert.AreEqual("Poslano", p.ObavijestiDataGridView.Rows(0).Cells(3).Value)
         Assert.AreEqual(Color.Yellow.ToArgb(), Boja(p.PictureBox1.BackgroundImage).ToArgb())
 
-        ' A second employee, as the grid's new row adds one.
-        Dim novi = CType(p.DjelatnicinaprojektuBindingSource.AddNew(), DataRowView)
-        novi("iddjelatnika") = ivo
-        novi("vrijednostsatarada") = 50
-        novi("predvidjenbrojsati") = 30
-        novi.EndEdit()
+        ' A second employee in the grid's last, blank row, as a user enters it: the rate, the employee
+        ' chosen from the list, then the hours, the last cell not left.
+        Dim g = p.DjelatnicinaprojektuDataGridView
+        Dim redak As Integer = g.RowCount - 1
+        Modalni.UpisiUCeliju(g, 3, redak, "50")
+        Modalni.IzaberiUCeliji(g, 2, redak, ivo)
+        Modalni.UpisiUCeliju(g, 4, redak, "30")
         p.PredvbrojsatiTextBox.Text = "80"
         Dim poruke = Modalni.Pokreni(Sub() Modalni.Klik(p.Label2)).Poruke
         Assert.That(poruke(0), Does.StartWith("Vrijeme po djelatnicima se ne poklapa"))
@@ -117,8 +119,10 @@ Public Class AdminTests
         Assert.AreEqual("Uspješno snimljeno!", poruke.Last())
         Assert.AreEqual(2400, CInt(Sql("SELECT [pred vidjenouKN] FROM djelatnicinaprojektu WHERE idprojekta = @p0 AND iddjelatnika = @p1", p2, ana)))
         Assert.AreEqual(1500, CInt(Sql("SELECT [pred vidjenouKN] FROM djelatnicinaprojektu WHERE idprojekta = @p0 AND iddjelatnika = @p1", p2, ivo)))
+        Assert.AreEqual(2, CInt(Sql("SELECT COUNT(*) FROM djelatnicinaprojektu")))
+        Assert.AreEqual(1, CInt(Sql("SELECT Voditeljprojekta FROM projektiosnovna WHERE ID = @p0", p2)))
 
-        Dim djelatnici = Function() p.DjelatnicinaprojektuDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells(2).Value)).ToArray()
+        Dim djelatnici = Function() p.DjelatnicinaprojektuDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not IsDBNull(r.Cells(2).Value)).Select(Function(r) CInt(r.Cells(2).Value)).ToArray()
         Assert.AreEqual({ana, ivo}, djelatnici())
         p.Dispose()
         Modalni.Klik(a.Label5)

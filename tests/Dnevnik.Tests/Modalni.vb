@@ -85,6 +85,16 @@ Public Class Modalni
         g.EditingControl.Text = tekst
     End Sub
 
+    ''' <summary>Chooses a value in a grid's combo cell, as a user picks it from the list.</summary>
+    Public Shared Sub IzaberiUCeliji(ByVal g As DataGridView, ByVal stupac As Integer, ByVal redak As Integer, ByVal vrijednost As Object)
+        g.CurrentCell = g(stupac, redak)
+        g.BeginEdit(True)
+        Dim izbor = CType(g.EditingControl, ComboBox)
+        izbor.SelectedValue = vrijednost
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(izbor, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>A mouse click on a grid's cell, or a double click, as the mouse gives it.</summary>
     Public Shared Sub KlikNaCeliju(ByVal g As DataGridView, ByVal stupac As Integer, ByVal redak As Integer, Optional ByVal dvaput As Boolean = False)
         Dim r = g.GetCellDisplayRectangle(stupac, redak, False)
