@@ -50,12 +50,14 @@ Public Class Form1
 
         Catch ex As Exception
             MsgBox("Prijava korisnika koji nemaju definiranu lozinku nije dozvoljena!")
+            lozinka = Nothing
         End Try
 
         Try
             kategorija = (DjelatniciTableAdapter.Kategorija(Imeiprezime))
         Catch ex As Exception
             MsgBox("Izabrani korisnik nema određenu kategoriju te se ne može prijaviti!")
+            kategorija = Nothing
         End Try
         upisanalozinka = TextBox1.Text
         If upisanalozinka = "" Then
@@ -117,12 +119,14 @@ Public Class Form1
                 lozinka = DjelatniciTableAdapter.Lozinkadjelatnika(Imeiprezime)
             Catch ex As Exception
                 MsgBox("Prijava korisnika koji nemaju definiranu lozinku nije dozvoljena!")
+                lozinka = Nothing
             End Try
 
             Try
                 kategorija = DjelatniciTableAdapter.Kategorija(Imeiprezime)
             Catch ex As Exception
                 MsgBox("Izabrani korisnik nema određenu kategoriju te se ne može prijaviti!")
+                kategorija = Nothing
             End Try
             upisanalozinka = TextBox1.Text
             If upisanalozinka = "" Then

@@ -68,15 +68,20 @@ Public Class Pregledobavijestinacekanju
                 Exit Sub
             End If
 
-            Dim smtpClijent As SmtpClient = New SmtpClient(My.Settings.mailserver)
-            Dim clanak As MailMessage = New MailMessage()
-            clanak.From = New MailAddress(posiljatelj, posiljatelj_ime)
-            clanak.To.Add(New MailAddress(primatelj, primatelj_ime))
-            clanak.Subject = predmet
-            clanak.Body = sadrzajporuke
-            ' If Send throws, the record and the delete below never run, so the message stays
-            ' queued.
-            smtpClijent.Send(clanak)
+            Using smtpClijent As SmtpClient = New SmtpClient(My.Settings.mailserver), clanak As MailMessage = New MailMessage()
+                clanak.From = New MailAddress(posiljatelj, posiljatelj_ime)
+                clanak.To.Add(New MailAddress(primatelj, primatelj_ime))
+                clanak.Subject = predmet
+                clanak.Body = sadrzajporuke
+                ' If Send fails, the record and the delete below never run, so the message stays
+                ' queued.
+                Try
+                    smtpClijent.Send(clanak)
+                Catch ex As Exception
+                    MsgBox("Poruka nije poslana! " & ex.Message)
+                    Exit Sub
+                End Try
+            End Using
 
             Dim poslano As String
             Dim datum As Date

@@ -220,6 +220,7 @@ Public Class admin
         Dim izabraniprojekt As Integer
         Dim posebnaporuka As String
 
+        If ProjektiosnovnaDataGridView.SelectedRows.Count = 0 Then Exit Sub
         izabraniprojekt = ProjektiosnovnaDataGridView.SelectedRows(0).Cells(0).Value
         posebnaporuka = MsgBox("Želite stvarno obrisati označeni projekt? Obrisani podaci se ne mogu povratiti!", MsgBoxStyle.YesNo)
 
@@ -256,6 +257,7 @@ Public Class admin
         Dim datumporuke As Date
         Dim brojneprocitanih As String
 
+        If ObavijestinacekanjuDataGridView.SelectedRows.Count = 0 Then Exit Sub
         obavijest = ObavijestinacekanjuDataGridView.SelectedRows(0).Cells(3).Value
         Dim result = MsgBox("Želite stvarno poslati poruku sadržaja :" & obavijest & ", investitoru?", MsgBoxStyle.YesNo)
 
@@ -289,15 +291,20 @@ Public Class admin
             Dim [To] As [String] = temail
             Dim ToName As [String] = "Arh biro"
 
-            Dim SmtpMail As New System.Net.Mail.SmtpClient(My.Settings.mailserver)
-            Dim MyMail As New System.Net.Mail.MailMessage()
+            Using SmtpMail As New System.Net.Mail.SmtpClient(My.Settings.mailserver), MyMail As New System.Net.Mail.MailMessage()
 
-            MyMail.From = New System.Net.Mail.MailAddress(From, FromName)
-            MyMail.To.Add(New System.Net.Mail.MailAddress([To], ToName))
-            MyMail.Subject = Subject
-            MyMail.Body = Body
+                MyMail.From = New System.Net.Mail.MailAddress(From, FromName)
+                MyMail.To.Add(New System.Net.Mail.MailAddress([To], ToName))
+                MyMail.Subject = Subject
+                MyMail.Body = Body
 
-            SmtpMail.Send(MyMail)
+                Try
+                    SmtpMail.Send(MyMail)
+                Catch ex As Exception
+                    MsgBox("Poruka nije poslana! " & ex.Message)
+                    Exit Sub
+                End Try
+            End Using
 
             'pročitaj tip obavijesti-projekta
             tip = ObavijestinacekanjuDataGridView.SelectedRows(0).Cells(2).Value
@@ -322,6 +329,7 @@ Public Class admin
             brojneprocitanih = ObavijestinacekanjuTableAdapter.brojneprocitanihobavijesti
 
             Label22.Text = brojneprocitanih
+            Label22.Visible = True
             If brojneprocitanih = 0 Then
                 Label22.Visible = False
             End If
@@ -333,6 +341,7 @@ Public Class admin
         Dim iddokumenta As String
         Dim posebnaporuka, obavijest, brojneprocitanih As String
 
+        If ObavijestinacekanjuDataGridView.SelectedRows.Count = 0 Then Exit Sub
         obavijest = ObavijestinacekanjuDataGridView.SelectedRows(0).Cells(3).Value
         posebnaporuka = MsgBox("Želite stvarno obrisati poruku sadržaja :" & obavijest & ", ?", MsgBoxStyle.YesNo)
 
@@ -348,6 +357,7 @@ Public Class admin
 
             brojneprocitanih = ObavijestinacekanjuTableAdapter.brojneprocitanihobavijesti
             Label22.Text = brojneprocitanih
+            Label22.Visible = True
             If brojneprocitanih = 0 Then
                 Label22.Visible = False
             End If
@@ -377,6 +387,7 @@ Public Class admin
         'PREGLED SADRŽAJA OBAVIJESTI 
         Dim izabranaobavijest As Integer
 
+        If ObavijestinacekanjuDataGridView.SelectedRows.Count = 0 Then Exit Sub
         izabranaobavijest = ObavijestinacekanjuDataGridView.SelectedRows(0).Cells(0).Value
         My.Settings.izabranaobavijest = izabranaobavijest
 
@@ -395,6 +406,7 @@ Public Class admin
         'OSVJEZI BROJ NEPROČITANIH OBAVIJESTI 
         brojneprocitanih = ObavijestinacekanjuTableAdapter.brojneprocitanihobavijesti
         Label22.Text = brojneprocitanih
+        Label22.Visible = True
         If brojneprocitanih = 0 Then
             Label22.Visible = False
         End If

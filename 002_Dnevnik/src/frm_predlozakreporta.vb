@@ -56,7 +56,7 @@ Public Class frm_predlozakreporta
     Sub jedanprojektdatumski()
 
 
-        Me.queryreportTableAdapter.sviradovinajednomprojektu(Me.logbookDataSet.queryreport, My.Settings.report_brojprojekta)
+        Me.queryreportTableAdapter.jedanprojektoddo(Me.logbookDataSet.queryreport, My.Settings.report_brojprojekta, My.Settings.report_datumod, My.Settings.report_datumdo)
         ReportViewer5.Visible = True
         ReportViewer5.RefreshReport()
 

@@ -327,6 +327,10 @@ Namespace logbookDataSetTableAdapters
         Public Overridable Function sviradovinajednomprojektu(ByVal dataTable As logbookDataSet.queryreportDataTable, ByVal brojprojekta As String) As Integer
             Return Me.FillBy(dataTable, Me.SelectSql & " WHERE p.[broj projekta] = @p0 ORDER BY r.datum", brojprojekta)
         End Function
+        Public Overridable Function jedanprojektoddo(ByVal dataTable As logbookDataSet.queryreportDataTable, ByVal brojprojekta As String, ByVal datumod As Date, ByVal datumdo As Date) As Integer
+            Return Me.FillBy(dataTable, Me.SelectSql & " WHERE p.[broj projekta] = @p0 AND date(r.datum) BETWEEN date(@p1) AND date(@p2) ORDER BY r.datum", _
+                             brojprojekta, datumod, datumdo)
+        End Function
     End Class
 
     '''<summary>Each employee on each project, with the planned and worked hours and their values.</summary>

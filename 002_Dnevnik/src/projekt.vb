@@ -49,12 +49,11 @@ Public Class projekt
             MsgBox("Izaberite investitora!")
             Exit Sub
         End If
-        procedurazasnimanjje()
-        ' Runs even when the save failed.
-        Label2.ForeColor = Color.DimGray
+        ' Only a save that went through marks the changes as saved.
+        If procedurazasnimanjje() Then Label2.ForeColor = Color.DimGray
     End Sub
 
-    Public Sub procedurazasnimanjje()
+    Public Function procedurazasnimanjje() As Boolean
         Dim vrijednostsatirada As Decimal
         Dim predvidjenbrojsati As Decimal
         Dim ukupnovrijednostukn As Decimal
@@ -79,7 +78,7 @@ Public Class projekt
         Dim utvrdjenbrojsati As Decimal
         Dim brojutrosenihsati As Decimal = 0
         Dim ukupniplaniraniprihod As Decimal
-        utvrdjenbrojsati = (PredvbrojsatiTextBox.Text)
+        Decimal.TryParse(PredvbrojsatiTextBox.Text, utvrdjenbrojsati)
         For Each r As DataGridViewRow In DjelatnicinaprojektuDataGridView.Rows
             Try
                 ukupniplaniraniprihod = (r.Cells(4).Value)
@@ -93,8 +92,8 @@ Public Class projekt
             MsgBox("Vrijeme po djelatnicima se ne poklapa sa ukupnim vremenom za projekt. Molimo provjerite stavke! Ukupno vrijeme za projekt je " & utvrdjenbrojsati & " h" & ", a za djelatnike je ukupno upisano " & brojutrosenihsati & "h")
         End If
         Try
-            ' ValidateChildren and EndEdit push pending edits into the dataset before UpdateAll; any
-            ' failure is swallowed and the success message is skipped. Mono stops at the first field it
+            ' ValidateChildren and EndEdit push pending edits into the dataset before UpdateAll; a
+            ' failure is shown in place of the success message. Mono stops at the first field it
             ' can't parse back, such as the disabled totals, so only the enabled fields are validated.
             Me.ValidateChildren(ValidationConstraints.Enabled)
             Me.ProjektiosnovnaBindingSource.EndEdit()
@@ -106,9 +105,13 @@ Public Class projekt
             Me.DjelatnicinaprojektuTableAdapter.Fill(Me.LogbookDataSet.djelatnicinaprojektu)
             povezitablice()
             MsgBox("Uspješno snimljeno!")
+            Return True
         Catch ex As Exception
+            MsgBox("Promjene nisu snimljene! " & ex.Message)
+            povezitablice()
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub povezitablice()
         dodajprazanredak()

@@ -65,7 +65,8 @@ Public Class testreport
 
     End Sub
     Sub jedanprojektdatumski()
-        Me.queryreportTableAdapter.sviradovinajednomprojektu(Me.logbookDataSet.queryreport, My.Settings.report_brojprojekta)
+        Me.queryreportTableAdapter.jedanprojektoddo(Me.logbookDataSet.queryreport, My.Settings.report_brojprojekta, _
+                                                    My.Settings.report_datumod, My.Settings.report_datumdo)
         ReportViewer5.Visible = True
         ReportViewer5.RefreshReport()
 

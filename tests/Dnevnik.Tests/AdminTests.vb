@@ -80,10 +80,28 @@ Public Class AdminTests
         Assert.AreEqual("Vrtić", Otvoreni(Of Global.Dnevnik.projekt)().NazivTextBox.Text)
     End Sub
 
-    <Test> Public Sub OtvoriProjektBezProjektaJavljaPoruku()
+    <Test> Public Sub BezProjektaOtvaranjeJavljaPorukuABrisanjeNistaNeRadi()
         Dim a = OtvoriAdmin()
         Assert.AreEqual({"Niste izabrali nijedan projekt ili nemate kreiranih projekata!"}, Modalni.Pokreni(Sub() Modalni.Klik(a.Label5)).Poruke)
         Assert.IsNull(Otvoreni(Of Global.Dnevnik.projekt)())
+        Assert.IsEmpty(Modalni.Pokreni(Sub() a.ObrišiIzabraniprojektToolStripMenuItem.PerformClick()).Poruke)
+    End Sub
+
+    <Test> Public Sub SnimanjeProjektaBezPredvidjenihSatiIliBazeNeRusiProgram()
+        Dim inv As Integer = DodajInvestitora("Grad", "")
+        DodajProjekt("P1", inv, 100, 75, 0)
+        Dim ana As Integer = Djelatnik("Ana", 2, "a")
+        Dim a = OtvoriAdmin()
+        Modalni.Klik(a.Label5)
+        Dim p = Otvoreni(Of Global.Dnevnik.projekt)()
+        p.PredvbrojsatiTextBox.Text = ""
+        Assert.AreEqual("Uspješno snimljeno!", Modalni.Pokreni(Sub() Modalni.Klik(p.Label2)).Poruke.Last())
+
+        ' A save that fails says so, and "Snimi promjene" stays red.
+        Modalni.IzaberiUCeliji(p.DjelatnicinaprojektuDataGridView, 2, 0, ana)
+        File.Delete(Baza)
+        StringAssert.StartsWith("Promjene nisu snimljene!", Modalni.Pokreni(Sub() Modalni.Klik(p.Label2)).Poruke.Last())
+        Assert.AreEqual(Color.Red, p.Label2.ForeColor)
     End Sub
 
     <Test> Public Sub DetaljProjektaSnimaDjelatnikeIPlaniranuVrijednost()

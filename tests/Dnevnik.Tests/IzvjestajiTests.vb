@@ -36,7 +36,7 @@ Public Class IzvjestajiTests
     <Test> Public Sub SedamIzvjestajaPokazujuRedoveSvojihUpita()
         Dim a = Pripremi()
         Izaberi(a, "Ana", "P1")
-        Assert.AreEqual({2, 3, 3, 4, 4, 2, 2}, {a.Label6, a.Label16, a.Label17, a.Label18, a.Label19, a.Label20, a.Label21}.Select(Function(g) Izvjestaj(g)).ToArray())
+        Assert.AreEqual({2, 3, 3, 4, 3, 2, 2}, {a.Label6, a.Label16, a.Label17, a.Label18, a.Label19, a.Label20, a.Label21}.Select(Function(g) Izvjestaj(g)).ToArray())
     End Sub
 
     <Test> Public Sub IzvjestajUzimaIzboreSPloce()

@@ -43,6 +43,9 @@ Public Class ObavijestiTests
 
         a.ObavijestinacekanjuDataGridView.ClearSelection()
         a.ObavijestinacekanjuDataGridView.Rows(0).Selected = True
+        ' No mail server listening: nothing leaves the queue.
+        StringAssert.StartsWith("Poruka nije poslana!", Modalni.Pokreni(Sub() a.PošaljiInvestitoruToolStripMenuItem.PerformClick(), DialogResult.Yes).Poruke.Last())
+        Assert.AreEqual(2, CInt(Sql("SELECT COUNT(*) FROM obavijestinacekanju")))
         Using server As New SmtpPrijemnik()
             Dim poruke = Modalni.Pokreni(Sub() a.PošaljiInvestitoruToolStripMenuItem.PerformClick(), DialogResult.Yes).Poruke
             StringAssert.StartsWith("Email poruka poslana", poruke.Last())
@@ -55,9 +58,13 @@ Public Class ObavijestiTests
         Modalni.Pokreni(Sub() a.PoništiObavijestToolStripMenuItem.PerformClick(), DialogResult.Yes)
         Assert.AreEqual(0, CInt(Sql("SELECT COUNT(*) FROM obavijestinacekanju")))
         Assert.IsFalse(a.Label22.Visible)
+        ' With the queue empty, the menu's send, cancel and open do nothing.
+        For Each stavka In {a.PošaljiInvestitoruToolStripMenuItem, a.PoništiObavijestToolStripMenuItem, a.OtvoriObavijestToolStripMenuItem}
+            Assert.IsEmpty(Modalni.Pokreni(Sub() stavka.PerformClick()).Poruke)
+        Next
     End Sub
 
-    <Test> Public Sub BezAdreseNistaSeNeSalje()
+    <Test> Public Sub BezAdreseIliPosluziteljaNistaSeNeSalje()
         Dim a = Pripremi("", "ured@biro.hr")
         a.OtvoriObavijestToolStripMenuItem.PerformClick()
         Dim p = Otvoreni(Of Global.Dnevnik.Pregledobavijestinacekanju)()
@@ -66,6 +73,8 @@ Public Class ObavijestiTests
         Sql("UPDATE investitori SET Email = 'grad@grad.hr'")
         Sql("UPDATE djelatnici SET Email = '' WHERE ID = 1")
         StringAssert.StartsWith("Djelatnik koji je slao poruku nema upisanu email adresu", Modalni.Pokreni(Sub() Modalni.Klik(p.Label1), DialogResult.Yes).Poruke.Last())
+        Sql("UPDATE djelatnici SET Email = 'ured@biro.hr' WHERE ID = 1")
+        StringAssert.StartsWith("Poruka nije poslana!", Modalni.Pokreni(Sub() Modalni.Klik(p.Label1), DialogResult.Yes).Poruke.Last())
         Assert.AreEqual(1, CInt(Sql("SELECT COUNT(*) FROM obavijestinacekanju")))
         Assert.AreEqual(0, CInt(Sql("SELECT COUNT(*) FROM obavijesti")))
     End Sub

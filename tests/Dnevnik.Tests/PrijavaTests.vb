@@ -76,7 +76,7 @@ Public Class PrijavaTests
         ZatvoriSve()
 
         ' A licensed machine past its trial date logs in and stays unlocked.
-        Console.WriteLine("DBG " & String.Join("|", Prijava("Administrator", "admin")) & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & f.IsDisposed)))
+        Prijava("Administrator", "admin")
         Assert.IsNotNull(Otvoreni(Of Global.Dnevnik.admin)())
         Assert.AreEqual(0, Postavke.zakljucano)
         Sql("UPDATE sati2 SET sta = 0")
