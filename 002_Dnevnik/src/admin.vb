@@ -38,7 +38,7 @@ Public Class admin
         End If
 
     End Sub
-    Private Sub ProjektiosnovnaDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProjektiosnovnaDataGridView.CellDoubleClick
+    Private Sub ProjektiosnovnaDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProjektiosnovnaDataGridView.CellDoubleClick
         Dim otvoriprojekti As Integer
 
         'postavi u settings instancu koji je projekti izabran
@@ -371,7 +371,7 @@ Public Class admin
 
     End Sub
 
-    Private Sub ObavijestinacekanjuDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ObavijestinacekanjuDataGridView.CellDoubleClick
+    Private Sub ObavijestinacekanjuDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ObavijestinacekanjuDataGridView.CellDoubleClick
         'PREGLED SADRŽAJA OBAVIJESTI 
         Dim izabranaobavijest As Integer
 
