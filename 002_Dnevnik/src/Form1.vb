@@ -11,9 +11,9 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim x As Integer
-            x = DjelatniciTableAdapter.izbrojidjelatnike()
-            If x > 1 Then
+            Dim brojdjelatnika As Integer
+            brojdjelatnika = DjelatniciTableAdapter.izbrojidjelatnike()
+            If brojdjelatnika > 1 Then
                 Label3.Visible = False
             End If
         Catch ex As Exception
@@ -112,7 +112,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Imeiprezime = ImeiprezimeComboBox.Text
 
             Try

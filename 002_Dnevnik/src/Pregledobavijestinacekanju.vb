@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Net.Mail
 
 Public Class Pregledobavijestinacekanju
@@ -18,8 +17,6 @@ Public Class Pregledobavijestinacekanju
         Dim prozor As Integer
         prozor = MsgBox("Želite stvarno obrisati poruku sadržaja :" & sadrzajporuke & ", ?", MsgBoxStyle.YesNo)
         If prozor = MsgBoxResult.Yes Then
-            Dim idporuke As String
-            idporuke = IDTextBox.Text
             Me.ObavijestinacekanjuTableAdapter.brisiobavijest(My.Settings.izabranaobavijest)
             MsgBox("Obrisano!")
             Me.Close()

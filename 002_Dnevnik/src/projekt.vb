@@ -77,12 +77,12 @@ Public Class projekt
         Next
         Dim utvrdjenbrojsati As Decimal
         Dim brojutrosenihsati As Decimal = 0
-        Dim ukupniplaniraniprihod As Decimal
+        Dim predvidjenisatidjelatnika As Decimal
         Decimal.TryParse(PredvbrojsatiTextBox.Text, utvrdjenbrojsati)
         For Each r As DataGridViewRow In DjelatnicinaprojektuDataGridView.Rows
             Try
-                ukupniplaniraniprihod = (r.Cells(4).Value)
-                brojutrosenihsati = brojutrosenihsati + ukupniplaniraniprihod
+                predvidjenisatidjelatnika = (r.Cells(4).Value)
+                brojutrosenihsati = brojutrosenihsati + predvidjenisatidjelatnika
             Catch ex As Exception
             End Try
         Next
