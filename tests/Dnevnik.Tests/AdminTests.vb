@@ -1,6 +1,6 @@
 Imports System.Drawing
 
-''' <summary>Jobs 5 to 11: the project list, deleting, new projects, the project detail, employees, investors, the mail server.</summary>
+''' <summary>The project list, deleting, new projects, the project detail, employees, investors, the mail server.</summary>
 Public Class AdminTests
     Inherits DnevnikTest
 

@@ -1,4 +1,4 @@
-''' <summary>Job 12: an employee logs hours and queues a notice; the worked-hours totals follow.</summary>
+''' <summary>An employee logs hours and queues a notice; the worked-hours totals follow.</summary>
 Public Class EvidencijaSatiTests
     Inherits DnevnikTest
 

@@ -1,4 +1,4 @@
-''' <summary>Job 14: the seven reports, each on the employee, project number and dates chosen on the panel.</summary>
+''' <summary>The seven reports, each on the employee, project number and dates chosen on the panel.</summary>
 Public Class IzvjestajiTests
     Inherits DnevnikTest
 

@@ -1,4 +1,4 @@
-''' <summary>Job 13: queued notices, sent by e-mail to the project's investor from the logged-in user, or deleted.</summary>
+''' <summary>Queued notices, sent by e-mail to the project's investor from the logged-in user, or deleted.</summary>
 Public Class ObavijestiTests
     Inherits DnevnikTest
 

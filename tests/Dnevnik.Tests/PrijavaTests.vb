@@ -1,4 +1,4 @@
-''' <summary>Jobs 2, 3 and 4: the start, the login, the 15-day trial and activation.</summary>
+''' <summary>The start, the login, the 15-day trial and activation.</summary>
 Public Class PrijavaTests
     Inherits DnevnikTest
 
